@@ -1,0 +1,4 @@
+Partial Public Class Calci
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,2 @@
+Partial Public Class Problem3pic
+End Class
