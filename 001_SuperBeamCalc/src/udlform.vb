@@ -41,7 +41,7 @@ Public Class udlform
         zs = Math.Round(zs, 4)
         lblzs.Text = "Zero Shear is at: " + zs.ToString
     End Sub
-    Private Sub btncalc_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncalc.Click
+    Private Sub btncalc_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncalc.ClickButton
         ' getval must run first, because the later steps read the shared fields rather than the
         ' text boxes.
         getval()

@@ -1,0 +1,15 @@
+''' <summary>
+''' The exit confirmation that Select a Beam's Exit opens. Yes ends the program, taking the tray
+''' icon away first so it does not linger; No closes only this window.
+''' </summary>
+Public Class SURE
+
+    Private Sub btnyes_ClickButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnyes.ClickButton
+        Design_beam.ntfSystemInfo.Visible = False
+        Application.Exit()
+    End Sub
+
+    Private Sub btnno_ClickButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnno.ClickButton
+        Me.Close()
+    End Sub
+End Class
