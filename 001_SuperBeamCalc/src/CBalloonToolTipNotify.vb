@@ -17,7 +17,13 @@ Public Class CBalloonToolTipNotify
     Public Sub ShowNotifyBalloonTip(ByVal text As String, ByVal title As String, ByVal iconType As enumIconType, ByVal timeout As Integer)
         mIcon.Icon = SystemIcons.Information
         mIcon.Visible = True
-        mIcon.ShowBalloonTip(timeout, title, text, CType(iconType, ToolTipIcon))
+        Try
+            mIcon.ShowBalloonTip(timeout, title, text, CType(iconType, ToolTipIcon))
+        Catch ex As NullReferenceException
+            ' Mono's WinForms fails once when it replaces a balloon that is still up; the second
+            ' try shows the new one.
+            mIcon.ShowBalloonTip(timeout, title, text, CType(iconType, ToolTipIcon))
+        End Try
     End Sub
 
     Private Sub mIcon_BalloonTipClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles mIcon.BalloonTipClosed

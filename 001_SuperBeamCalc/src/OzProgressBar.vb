@@ -592,11 +592,11 @@ Public Class OzProgressBar
                             ' Only one block of BarWidth pixels is drawn, its right edge at the
                             ' fill position. Near the start its left edge is negative and the part
                             ' left of the control is clipped.
-                            _rect2 = New Rectangle(_width - _BarWidth, 2, _BarWidth, _bmp.Height - 2)
+                            _rect2 = New Rectangle(_width - Me._BarWidth, 2, Me._BarWidth, _bmp.Height - 2)
                             _g.FillRectangle(New SolidBrush(_BarColor), _rect2)
 
                         Case BarTypeConstants.Bar3D
-                            _rect2 = New Rectangle(_width - _BarWidth, 2, _BarWidth, _bmp.Height - 2)
+                            _rect2 = New Rectangle(_width - Me._BarWidth, 2, Me._BarWidth, _bmp.Height - 2)
                             _g.FillRectangle(New SolidBrush(_BarColor), _rect2)
                             ControlPaint.DrawBorder3D(_g, _rect2, Border3DStyle.RaisedOuter)
 
