@@ -378,7 +378,6 @@ Partial Class frmMain
         Me.picSheet.Size = New System.Drawing.Size(315, 191)
         Me.picSheet.TabIndex = 28
         Me.picSheet.TabStop = False
-        Me.picSheet.Visible = False
         '
         'UFlatButton4
         '
@@ -463,7 +462,6 @@ Partial Class frmMain
         Me.UFlatButton2.Style = UFlatButton.ButtonStyle.Popup
         Me.UFlatButton2.TabIndex = 24
         Me.ToolTip1.SetToolTip(Me.UFlatButton2, "Draw S.F.D and B.M.D")
-        Me.UFlatButton2.Visible = False
         '
         'UFlatButton1
         '

@@ -454,7 +454,6 @@ Public Class frmMain
     End Sub
 
     Public Sub PlotSFD()
-        Dim pen As Pen
         Xaxis1.Transform(World1)
         pen.Color = Color.Red
         Sheet.DrawPath(pen, Xaxis1)
@@ -606,6 +605,8 @@ Public Class frmMain
     End Sub
 
     Private Sub UFlatButton2_ClickButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UFlatButton2.ClickButton
+        getbmp()
+        setSheet()
         Limit()
         ShearAllPlot()
         MomAllPlot()

@@ -1,14 +1,16 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Answers the message boxes a form opens while a test drives it: each one's text is kept in
-''' Messages and the box is closed with the chosen answer, so the modal loop returns.
+''' Answers the message boxes and file dialogs a form opens while a test drives it: each box's
+''' text is kept in Messages and the box is closed with the chosen answer; a file dialog gets
+''' FileAnswer typed in as its file name, or is cancelled when that is Nothing.
 ''' </summary>
 Public Class ModalWatcher
     Implements IDisposable
 
     Public ReadOnly Messages As New List(Of String)
     Public Answer As DialogResult = DialogResult.OK
+    Public FileAnswer As String
     Private WithEvents Poll As New Timer With {.Interval = 50}
 
     Public Sub New()
@@ -16,9 +18,20 @@ Public Class ModalWatcher
     End Sub
 
     Private Sub Poll_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Poll.Tick
+        Dim flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name = "DialogForm" AndAlso f.Visible Then
+                Dim dialog As Object = f.GetType().GetField("owner", flags).GetValue(f)
+                Dim field As Func(Of String, Object) = Function(name) GetType(FileDialog).GetField(name, flags).GetValue(dialog)
+                If FileAnswer Is Nothing Then
+                    CType(field("cancelButton"), Button).PerformClick()
+                Else
+                    CType(field("fileNameComboBox"), ComboBox).Text = FileAnswer
+                    CType(field("openSaveButton"), Button).PerformClick()
+                End If
+                Continue For
+            End If
             If f.GetType().Name <> "MessageBoxForm" Then Continue For
-            Dim flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
             Messages.Add(CStr(f.GetType().GetField("msgbox_text", flags).GetValue(f)))
             Dim buttons() As Button = CType(f.GetType().GetField("buttons", flags).GetValue(f), Button())
             Dim chosen As Button = buttons.FirstOrDefault(Function(b) b IsNot Nothing AndAlso b.DialogResult = Answer)
