@@ -24,12 +24,12 @@ Public Class Problem1
     Dim originx, originy As Single
     Dim world1, world2 As Matrix
     Dim smoothingmode As SmoothingMode
-    Dim xaxis1, yaxis1, xaxis2, yaxis2 As GraphicsPath
+    Dim xaxis1, yaxis1, xaxis2, yaxis2 As New GraphicsPath
 
     'Tool tips.........................
-    Private TT1 As CBalloonToolTip
-    Private TT2 As CBalloonToolTip
-    Dim SFD, BMD, SVal As GraphicsPath
+    Private TT1 As New CBalloonToolTip
+    Private TT2 As New CBalloonToolTip
+    Dim SFD, BMD, SVal As New GraphicsPath
     Dim startpt, endpt As Point
     Dim brush As Brush
     'End of Tool tips.....................
@@ -189,6 +189,8 @@ Public Class Problem1
         xx = -5
         yy = r1
         yyy = -pa
+        xaxis1.Reset()
+        yaxis1.Reset()
         xaxis1.AddLine(New PointF(xx, 0), New PointF(xxx, 0))
         yaxis1.AddLine(New PointF(0, yy), New PointF(0, yyy))
     End Sub
@@ -200,6 +202,8 @@ Public Class Problem1
         xx = -5
         yy = pb * y
         yyy = -pb * y
+        xaxis2.Reset()
+        yaxis2.Reset()
         xaxis2.AddLine(New PointF(xx, 0), New PointF(xxx, 0))
         yaxis2.AddLine(New PointF(0, yy), New PointF(0, yyy))
     End Sub
@@ -219,6 +223,7 @@ Public Class Problem1
         ptsShe(5) = New PointF((x + y), -pa + r1 - pb)
         ptsShe(6) = New PointF((x + y + z), -pa + r1 - pb)
         ptsShe(7) = New PointF((x + y + z), -pa + r1 - pb + r2)
+        SFD.Reset()
         SFD.AddLines(ptsShe)
         ' Closing joins the last point back to the origin along the axis, giving a polygon that
         ' FillPath can shade.
@@ -235,6 +240,7 @@ Public Class Problem1
         ptsbmd(1) = New PointF(x, -pa * x)
         ptsbmd(2) = New PointF((x + y), -pa * x + r1 * y)
         ptsbmd(3) = New PointF((x + y + z), 0)
+        BMD.Reset()
         BMD.AddLines(ptsbmd)
         BMD.CloseFigure()
     End Sub
@@ -406,6 +412,7 @@ Public Class Problem1
         UFlatButton2.Visible = True
     End Sub
     Private Sub CopyOutPut()
+        No = 2
         txtp1.Copy()
         txtx.Copy()
         txtz.Copy()

@@ -15,6 +15,8 @@ Module savefile2
             Input = Input & "Location Data:" & vbCrLf & vbCrLf
             Input = Input & "    x = " & Problem1.txtx.Text & "    y = " & Problem1.txty.Text & "    z = " & Problem1.txtz.Text & vbCrLf
             Input = Input & "End of File"
+
+            sInputFile = Input
         End If
 
     End Sub
@@ -31,6 +33,7 @@ Module savefile2
             Dim Path As String = ""
             Dim sWrite As String = ""
             Path = saveFileDialog1.FileName
+            sWrite = sInputFile
             ' Append mode creates the file if missing and otherwise adds to its end.
             My.Computer.FileSystem.WriteAllText(Path, sWrite, True)
         End If
