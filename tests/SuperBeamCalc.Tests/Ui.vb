@@ -46,11 +46,13 @@ Public Module Ui
         Raise(target, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
     End Sub
 
+    ''' <summary>A private field of target, or a WithEvents one (which VB makes a property).</summary>
     Public Function Field(ByVal target As Object, ByVal name As String) As Object
         Dim t As Type = target.GetType()
-        While t.GetField(name, Hidden) Is Nothing
+        While t.GetField(name, Hidden) Is Nothing AndAlso t.GetProperty(name, Hidden) Is Nothing
             t = t.BaseType
         End While
+        If t.GetField(name, Hidden) Is Nothing Then Return t.GetProperty(name, Hidden).GetValue(target)
         Return t.GetField(name, Hidden).GetValue(target)
     End Function
 
