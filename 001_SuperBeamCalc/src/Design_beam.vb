@@ -141,7 +141,6 @@ Public Class Design_beam
         If Dialog1.nvrminfrm.Checked = False Then
             Me.Hide()
         End If
-        Me.Hide()
         ntfSystemInfo.Visible = True
         ntfSystemInfo.Text = "Beam Analysis Tool"
     End Sub
@@ -151,7 +150,6 @@ Public Class Design_beam
         If Dialog1.nvrminfrm.Checked = False Then
             Me.Hide()
         End If
-        Me.Hide()
         ntfSystemInfo.Visible = True
         ntfSystemInfo.Text = "Beam Analysis Tool"
     End Sub
@@ -177,6 +175,10 @@ Public Class Design_beam
             eventArgs.Cancel = Cancel
             Me.Hide()
             mybool = False
+        Else
+            ' Hidden before the form disposes it: Mono shows a visible tray icon again as it is
+            ' disposed, and the process then never ends.
+            ntfSystemInfo.Visible = False
         End If
     End Sub
 
@@ -207,7 +209,7 @@ Public Class Design_beam
     End Sub
 
     Private Sub OptionsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionsToolStripMenuItem1.Click
-        Dialog1.Show()
+        Dialog1.ShowDialog()
     End Sub
 
     ''' <summary>

@@ -60,8 +60,6 @@ Public Class StartTests
         Assert.NotNull(OpenForm(Of Unit)())
         beam.CalculatorToolStripMenuItem2.PerformClick()
         Assert.NotNull(OpenForm(Of Calci)())
-        beam.OptionsToolStripMenuItem1.PerformClick()
-        Assert.NotNull(OpenForm(Of Dialog1)())
         beam.HelpToolStripMenuItem2.PerformClick()
         Assert.NotNull(OpenForm(Of Help)())
         beam.AboutUsToolStripMenuItem1.PerformClick()
@@ -108,8 +106,54 @@ Public Class StartTests
         beam.Show()
         Assert.True(beam.TopMost)
         Assert.NotNull(Field(beam, "agentCharacter"))
-        Click(beam.PictureBox1)
+        For Each picture As PictureBox In {beam.PictureBox1, beam.PictureBox2, beam.PictureBox3, beam.PictureBox4}
+            Click(picture)
+            Assert.True(beam.Visible, picture.Name)
+        Next
+    End Sub
+
+    ''' <summary>Runs act on the modal dialog T from inside its own loop, once it shows.</summary>
+    Private Shared Sub OnceShown(Of T As Form)(ByVal act As Action(Of T))
+        Dim poll As New Timer With {.Interval = 50}
+        AddHandler poll.Tick, Sub()
+                                  If OpenForm(Of T)() Is Nothing Then Return
+                                  poll.Dispose()
+                                  act(OpenForm(Of T)())
+                              End Sub
+        poll.Start()
+    End Sub
+
+    <Fact>
+    Public Sub OptionsKeepTheirTicksAfterOKAndTheNextMenuObeysThem()
+        Dim beam As Design_beam = Forms.Forms.Design_beam
+        beam.Show()
+        OnceShown(Of Dialog1)(Sub(options)
+                                  options.nvrminfrm.Checked = True
+                                  options.OK_Button.PerformClick()
+                              End Sub)
+        beam.OptionsToolStripMenuItem1.PerformClick()
+        beam.UnitConverterToolStripMenuItem2.PerformClick()
+        Assert.NotNull(OpenForm(Of Unit)())
         Assert.True(beam.Visible)
+        Dim ticked As Boolean
+        OnceShown(Of Dialog1)(Sub(options)
+                                  ticked = options.nvrminfrm.Checked
+                                  options.Cancel_Button.PerformClick()
+                              End Sub)
+        beam.OptionsToolStripMenuItem1.PerformClick()
+        Assert.True(ticked)
+    End Sub
+
+    <Fact>
+    Public Sub TheSecondCloseTakesTheTrayIconAwayWithTheForm()
+        Dim beam As Design_beam = Forms.Forms.Design_beam
+        beam.Show()
+        beam.Close()
+        Raise(beam.ntfSystemInfo, "OnDoubleClick", EventArgs.Empty)
+        beam.Close()
+        Assert.True(beam.IsDisposed)
+        ' Under Mono a tray icon still shown after its form is gone keeps the process from ending.
+        Assert.False(beam.ntfSystemInfo.Visible)
     End Sub
 
     <Fact>
