@@ -366,9 +366,10 @@ Public Class frmMain
 
     Private Sub UFlatButton4_ClickButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UFlatButton4.ClickButton
         Call Input1.mainOpenInput()
-        ' Loaded values never pass through the text boxes, so the input group is disabled to keep
-        ' Enter Values from overwriting them with box contents.
-        gbInput.Enabled = False
+        ' Loaded values never pass through the text boxes, so Enter Values and Add Point Load are
+        ' disabled to keep them from overwriting the loaded values with box contents.
+        btneval.Enabled = False
+        btnAddPL.Enabled = False
         Call CopyInput()
         Call CalcPX1.ArrSort()
 

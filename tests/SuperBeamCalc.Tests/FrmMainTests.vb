@@ -126,8 +126,9 @@ Public Class FrmMainTests
                 Click(fresh.UFlatButton4)
                 Assert.Equal(4, dialogs.Messages.Count)
             End Using
-            Assert.False(fresh.gbInput.Enabled)
-            For Each b As UFlatButton In {fresh.btnreac, fresh.btns, fresh.btnm}
+            Assert.False(fresh.btneval.Enabled OrElse fresh.btnAddPL.Enabled)
+            For Each b As UFlatButton In {fresh.btnreac, fresh.btns, fresh.btnm, fresh.btnpts, fresh.UFlatButton2}
+                Assert.True(b.Enabled, b.Caption)
                 Click(b)
             Next
             Assert.Equal("R1 = 16", fresh.lblRT1.Text)
