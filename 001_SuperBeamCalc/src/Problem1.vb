@@ -238,7 +238,7 @@ Public Class Problem1
         ' e.g. -10000 for pa = 10000, x = 1.
         ptsbmd(0) = New PointF(0, 0)
         ptsbmd(1) = New PointF(x, -pa * x)
-        ptsbmd(2) = New PointF((x + y), -pa * x + r1 * y)
+        ptsbmd(2) = New PointF((x + y), -pa * (x + y) + r1 * y)
         ptsbmd(3) = New PointF((x + y + z), 0)
         BMD.Reset()
         BMD.AddLines(ptsbmd)
@@ -626,6 +626,6 @@ Public Class Problem1
         getval()
         ' r1 again comes from the last reactions() call, and the moments print in the internal
         ' scaled units.
-        TextBox1.Text = "Ma = 0" & vbCrLf & "Mb = " & -pa * x & vbCrLf & "Mc = " & -pa * (x + y) + r1 * (y + z) - pb * z & vbCrLf & "Md = " & -pa * (x + y + z) + r1 * (y + z) - pb * z
+        TextBox1.Text = "Ma = 0" & vbCrLf & "Mb = " & -pa * x & vbCrLf & "Mc = " & -pa * (x + y) + r1 * y & vbCrLf & "Md = " & -pa * (x + y + z) + r1 * (y + z) - pb * z
     End Sub
 End Class

@@ -80,7 +80,7 @@ Public Class Problem4
         sectionbb()
 
         vd = vc
-        md = r1 * (x + y + z) - n * (y / 2) * (x + y + z - (y / 2 + z))
+        md = r1 * (x + y + z) - n * y * (y / 2 + z)
         md = Math.Round(md, 3)
         lblseccc.Text = "Vc = " & vc & " " & ureac & vbCrLf & "Vd = " & vd & " " & ureac & vbCrLf & " Mc = " & mc & " " & um & vbCrLf & "Md = " & md & " " & um
 
@@ -97,7 +97,7 @@ Public Class Problem4
         If probb4.TXT1.Text = "SI" Then
 
             ureac = " N"
-            um = " lb.ft"
+            um = " N.m"
 
         ElseIf probb4.TXT1.Text = "FPS" Then
 

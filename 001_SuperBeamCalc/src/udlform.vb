@@ -32,7 +32,7 @@ Public Class udlform
         lblr2.Text = "R2 = " + r2.ToString
     End Sub
     Sub moment()
-        m = w * L / 4
+        m = w * L ^ 2 / 8
         m = Math.Round(m, 4)
         lblm.Text = "Moment is: " + m.ToString
     End Sub

@@ -41,9 +41,9 @@ Public Class uvlform
         lblr2.Text = "R2= " + r2.ToString
     End Sub
     Sub moment()
-        ' The exponent binds tighter than * and /, so l is squared first. Example: w = 9, l = 3
-        ' gives 9*9/9*0.1111111111111111, about 1.
-        m = w * l ^ 2 / 9 * 0.1111111111111111
+        ' The exponent binds tighter than * and /, so l is squared first. Example: w = 6, l = 3
+        ' gives 6*9/(9*Sqrt(3)), about 3.4641.
+        m = w * l ^ 2 / (9 * Math.Sqrt(3))
         m = Math.Round(m, 4)
         lblm.Text = " Moment is: " + m.ToString
     End Sub

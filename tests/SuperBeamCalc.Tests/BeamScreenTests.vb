@@ -42,7 +42,10 @@ Public Class BeamScreenTests
         Click(p.btns)
         Assert.StartsWith("Va = -10000" & vbCrLf, p.txtS.Text)
         Click(p.btnm)
-        Assert.StartsWith("Ma = 0" & vbCrLf & "Mb = -10000" & vbCrLf, p.TextBox1.Text)
+        Assert.Equal("Ma = 0" & vbCrLf & "Mb = -10000" & vbCrLf & "Mc = 18000" & vbCrLf & "Md = 0", p.TextBox1.Text)
+        ' The diagram's point under P2 has the same moment.
+        p.makemom()
+        Assert.Equal(New PointF(3, 18000), CType(Field(p, "BMD"), Drawing2D.GraphicsPath).PathPoints(2))
         Click(p.UFlatButton3)
         Assert.DoesNotContain(Color.Aqua.ToArgb(), Colours(p.pic_sfd.Image))
         Click(p.btnreset)
@@ -122,7 +125,8 @@ Public Class BeamScreenTests
         p.txtx.Text = "2" : p.txty.Text = "4" : p.txtz.Text = "2" : p.txtn.Text = "10"
         Click(p.UFlatButton1)
         Assert.Equal("R1 = 20 N" & vbCrLf & vbCrLf & vbCrLf & "R2 = 20 N", p.lblreac.Text)
-        Assert.Contains("Mc = 40 ", p.lblsecbb.Text)
+        Assert.Contains("Mc = 40  N.m", p.lblsecbb.Text)
+        Assert.EndsWith("Md = 0  N.m", p.lblseccc.Text)
         p.Button27.PerformClick()
         Assert.True(p.IsDisposed)
         Assert.True(beam.Visible)
@@ -160,6 +164,7 @@ Public Class BeamScreenTests
         udl.txtw.Text = "10" : udl.txtl.Text = "6" : udl.txtx.Text = "3"
         Click(udl.btncalc)
         Assert.Equal("R1 = 30", udl.lblr1.Text)
+        Assert.Equal("Moment is: 45", udl.lblm.Text)
         Click(udl.UFlatButton1)
         Assert.Equal("R1 = 7.5", udl.lblu1r1.Text)
         Assert.Equal("R2 = 22.5", udl.lblu1r2.Text)
@@ -170,6 +175,7 @@ Public Class BeamScreenTests
         Click(uvl.btncalc)
         Assert.Equal("R1= 3", uvl.lblr1.Text)
         Assert.Equal("R2= 6", uvl.lblr2.Text)
+        Assert.Equal(" Moment is: 3.4641", uvl.lblm.Text)
         uvl.txtw2.Text = "6" : uvl.txtl2.Text = "4" : uvl.txtx2.Text = "1"
         Click(uvl.UFlatButton1)
         Assert.Equal("Moment is: 8", uvl.lblm2.Text)
