@@ -98,7 +98,7 @@ Partial Public Class Unit
                     Case "Mw"
                         answer = (value * 1.35582 * (10 ^ -6))
                 End Select
-            Case "lb-ft/min"
+            Case "lb-ft / min"
                 Select Case top
                     Case "cal/s"
                         answer = (value * 0.005397193)

@@ -31,7 +31,7 @@ Partial Public Class Unit
     Private Sub btnf_ClickButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnf.ClickButton
         getvalf()
         calcmass()
-        LogConversion("Mass", sfrommass, stomass)
+        LogConversion("Force", sfrommass, stomass)
     End Sub
 
     Private Sub btns_ClickButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btns.ClickButton

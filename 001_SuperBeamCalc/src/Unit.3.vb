@@ -288,9 +288,7 @@ Partial Public Class Unit
                         ' 0.45359237 kg × 9.80665 = 4.448221615 N per pound-force.
                         answer = value * 4.448221615
                 End Select
-            ' Select Case compares the text exactly, so this row is reached only when fromm is
-            ' spelled exactly "Kips".
-            Case "Kips"
+            Case "kips"
                 Select Case tom
                     Case "mg"
                         answer = value * 453592370

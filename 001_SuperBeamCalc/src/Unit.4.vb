@@ -154,21 +154,21 @@ Partial Public Class Unit
                     Case "N/sq m(pa)"
                         changedstress = value * 6894757.293
                     Case "psi"
-                        changedstress = value
+                        changedstress = value * 1000
                     Case "psf"
-                        changedstress = value * 144
+                        changedstress = value * 144000
                     Case "ksi"
                         changedstress = value
                     Case "ksf"
-                        changedstress = value * 0.001
+                        changedstress = value * 144
                     Case "ton/sq in"
-                        changedstress = value * 0.000446429
+                        changedstress = value * 0.446429
                     Case "ton/sq ft"
-                        changedstress = value * 0.064285714
+                        changedstress = value * 64.2857
                     Case "millibar"
-                        changedstress = value * 68.94757293
+                        changedstress = value * 68947.57
                     Case "bar"
-                        changedstress = value * 0.068947573
+                        changedstress = value * 68.947573
                 End Select
             Case "ksf"
                 Select Case tos

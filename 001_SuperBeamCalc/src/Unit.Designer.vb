@@ -1332,7 +1332,7 @@ Partial Class Unit
         Me.cbtod.FormattingEnabled = True
         Me.cbtod.GridColor = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.cbtod.GroupColor = System.Drawing.SystemColors.WindowText
-        Me.cbtod.Items.AddRange(New Object() {"---S.I", "N/cu mm", "N/cu cm", "N/cu m", "Kg/cu mm", "Kg/cu cm", "Kg/cu m", "---F.P.S", "lb/cu in", "lb/cu ft", "Kips/cu in", "kKps/cu ft", "---British", "Tonnes/cu mm", "Tonnes/cu cm", "Tonnes/cu m"})
+        Me.cbtod.Items.AddRange(New Object() {"---S.I", "N/cu mm", "N/cu cm", "N/cu m", "Kg/cu mm", "Kg/cu cm", "Kg/cu m", "---F.P.S", "lb/cu in", "lb/cu ft", "Kips/cu in", "Kips/cu ft", "---British", "Tonnes/cu mm", "Tonnes/cu cm", "Tonnes/cu m"})
         Me.cbtod.ItemSeparator1 = Global.Microsoft.VisualBasic.ChrW(44)
         Me.cbtod.ItemSeparator2 = Global.Microsoft.VisualBasic.ChrW(38)
         Me.cbtod.Location = New System.Drawing.Point(197, 99)
@@ -1349,7 +1349,7 @@ Partial Class Unit
         Me.cbfromd.FormattingEnabled = True
         Me.cbfromd.GridColor = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.cbfromd.GroupColor = System.Drawing.SystemColors.WindowText
-        Me.cbfromd.Items.AddRange(New Object() {"---S.I", "N/cu mm", "N/cu cm", "N/cu m", "Kg/cu mm", "Kg/cu cm", "Kg/cu m", "---F.P.S", "lb/cu in", "lb/cu ft", "Kips/cu in", "kKps/cu ft", "---British", "Tonnes/cu mm", "Tonnes/cu cm", "Tonnes/cu m"})
+        Me.cbfromd.Items.AddRange(New Object() {"---S.I", "N/cu mm", "N/cu cm", "N/cu m", "Kg/cu mm", "Kg/cu cm", "Kg/cu m", "---F.P.S", "lb/cu in", "lb/cu ft", "Kips/cu in", "Kips/cu ft", "---British", "Tonnes/cu mm", "Tonnes/cu cm", "Tonnes/cu m"})
         Me.cbfromd.ItemSeparator1 = Global.Microsoft.VisualBasic.ChrW(44)
         Me.cbfromd.ItemSeparator2 = Global.Microsoft.VisualBasic.ChrW(38)
         Me.cbfromd.Location = New System.Drawing.Point(79, 99)
@@ -1535,7 +1535,7 @@ Partial Class Unit
         Me.cbtop.FormattingEnabled = True
         Me.cbtop.GridColor = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.cbtop.GroupColor = System.Drawing.SystemColors.WindowText
-        Me.cbtop.Items.AddRange(New Object() {"---S.I", "w", "Kw", "Mw", "---F.P.S", "cal/s", "kcal/h", "lb-ft/s", "lb-ft/min", "---British", "Btu/s", "Btu/h", "Horsepower", "Erg/s"})
+        Me.cbtop.Items.AddRange(New Object() {"---S.I", "w", "Kw", "Mw", "---F.P.S", "cal/s", "Kcal/h", "lb-ft / s", "lb-ft / min", "---British", "Btu/s", "Btu/h", "Horsepower", "Erg/s"})
         Me.cbtop.ItemSeparator1 = Global.Microsoft.VisualBasic.ChrW(44)
         Me.cbtop.ItemSeparator2 = Global.Microsoft.VisualBasic.ChrW(38)
         Me.cbtop.Location = New System.Drawing.Point(196, 99)
@@ -1552,7 +1552,7 @@ Partial Class Unit
         Me.cbfromp.FormattingEnabled = True
         Me.cbfromp.GridColor = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.cbfromp.GroupColor = System.Drawing.SystemColors.WindowText
-        Me.cbfromp.Items.AddRange(New Object() {"---S.I", "w", "Kw", "Mw", "---F.P.S", "cal/s", "kcal/h", "lb-ft/s", "lb-ft/min", "---British", "Btu/s", "Btu/h", "Horsepower", "Erg/s"})
+        Me.cbfromp.Items.AddRange(New Object() {"---S.I", "w", "Kw", "Mw", "---F.P.S", "cal/s", "Kcal/h", "lb-ft / s", "lb-ft / min", "---British", "Btu/s", "Btu/h", "Horsepower", "Erg/s"})
         Me.cbfromp.ItemSeparator1 = Global.Microsoft.VisualBasic.ChrW(44)
         Me.cbfromp.ItemSeparator2 = Global.Microsoft.VisualBasic.ChrW(38)
         Me.cbfromp.Location = New System.Drawing.Point(89, 99)

@@ -46,6 +46,26 @@ Public Class UnitTests
     End Sub
 
     <Fact>
+    Public Sub EachUnitAsItsListNamesItConvertsAndForceLogsAsForce()
+        Dim u As Unit = unit
+        Assert.Equal("1000 lb", Convert(u.btnf, u.txtinf, u.cbfromm, u.cbtom, u.txtresf, "1", "kips", "lb"))
+        Assert.Equal("Force", CType(Field(u, "dt"), DataTable).Rows(0)(0))
+        Assert.Equal("1000 lb/cu ft", Convert(u.btnd, u.txtind, u.cbfromd, u.cbtod, u.txtresd, "1", "Kips/cu ft", "lb/cu ft"))
+        Assert.Equal("1.3558179 w", Convert(u.btnp, u.txtinp, u.cbfromp, u.cbtop, u.txtresp, "1", "lb-ft / s", "w"))
+        Assert.Equal("0.022596966 w", Convert(u.btnp, u.txtinp, u.cbfromp, u.cbtop, u.txtresp, "1", "lb-ft / min", "w"))
+        Assert.Equal("1.163 w", Convert(u.btnp, u.txtinp, u.cbfromp, u.cbtop, u.txtresp, "1", "Kcal/h", "w"))
+    End Sub
+
+    <Fact>
+    Public Sub KsiConvertsAsAThousandPsi()
+        Dim u As Unit = unit
+        Assert.Equal("2000 psi", Convert(u.btns, u.txtinst, u.cbfroms, u.cbtos, u.txtresst, "2", "ksi", "psi"))
+        For Each pair As KeyValuePair(Of String, Double) In New Dictionary(Of String, Double) From {{"psf", 144000}, {"ksf", 144}, {"ton/sq in", 0.446429}, {"ton/sq ft", 64.2857}, {"millibar", 68947.57}, {"bar", 68.947573}}
+            Assert.Equal(pair.Value, u.changestress(1, "ksi", pair.Key), 6)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub TheOwnFactorTabMultipliesAndNamesTheTypedUnit()
         unit.txtinnew.Text = "5"
         unit.txtfac.Text = "2.54"
