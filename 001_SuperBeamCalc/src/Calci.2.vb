@@ -20,6 +20,12 @@ Partial Public Class Calci
         EQlabel1.Text = "x"
         EQlabel2.Text = "y"
         EQlabel3.Text = "z"
+        ' View Constants switches between these two sizes. The designer's are not scaled with the
+        ' layout, so they come from it: the size the form opens with, and room for every control
+        ' with the margins it has at the left and top.
+        Dim all As IEnumerable(Of Control) = Controls.Cast(Of Control)()
+        MinimumSize = Size
+        MaximumSize = Size + New Size(all.Max(Function(c) c.Right) + all.Min(Function(c) c.Left), all.Max(Function(c) c.Bottom) + all.Min(Function(c) c.Top)) - ClientSize
     End Sub
 
     ''' <summary>
@@ -99,6 +105,8 @@ Partial Public Class Calci
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ArrowUp = Not ArrowUp
         Me.Size = If(ArrowUp, Me.MaximumSize, Me.MinimumSize)
+        ' Centred again, as the form starts, so that the larger size stays on the screen.
+        CenterToScreen()
     End Sub
 
     ''' <summary>

@@ -71,7 +71,7 @@ Public Class CalciTests
     End Sub
 
     <Fact>
-    Public Sub DeleteClearLogsViewConstantsAndReturnDoWhatTheySay()
+    Public Sub DeleteClearLogsAndReturnDoWhatTheySay()
         Key("1", "2", "Delete")
         Assert.Equal("1", Input.Text)
         Key("+", "x", "=")
@@ -84,13 +84,23 @@ Public Class CalciTests
         Assert.Equal("", calci.txtLog.Text)
         Key("Clear")
         Assert.Equal("", Input.Text & Output)
-        calci.Button1.PerformClick()
-        Assert.True(calci.ClientSize.Height > calci.txtLog.Bottom AndAlso calci.c_listbox.Items.Contains("Pi"))
-        calci.Button1.PerformClick()
-        Assert.True(calci.ClientSize.Height < calci.txtLog.Top)
         calci.Button27.PerformClick()
         Assert.True(calci.IsDisposed)
         Assert.True(Forms.Forms.Design_beam.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub ViewConstantsShowsEveryControlOnScreenThenTheOpeningSizeAgain()
+        Dim opening As Size = calci.Size
+        For Each expanded As Boolean In {True, False, True}
+            calci.Button1.PerformClick()
+            Dim shown As Control() = If(expanded, calci.Controls.Cast(Of Control)().ToArray(), {calci.Button1, calci.Button27, calci.cboEQ_UnitSystem})
+            For Each c As Control In shown
+                Assert.True(calci.ClientRectangle.Contains(c.Bounds), c.Name)
+            Next
+            Assert.True(Screen.FromControl(calci).WorkingArea.Contains(calci.Bounds))
+            If Not expanded Then Assert.Equal(opening, calci.Size)
+        Next
     End Sub
 
     <Fact>
