@@ -64,7 +64,7 @@ Partial Public Class Unit
                     Case "Horsepower"
                         answer = (value * 0.001559609)
                     Case "Erg/s"
-                        answer = (value * 1160000)
+                        answer = (value * 11630000)
                     Case "w"
                         answer = (value * 1.163)
                     Case "Kw"

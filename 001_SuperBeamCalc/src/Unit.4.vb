@@ -51,7 +51,7 @@ Partial Public Class Unit
                     Case "N/sq cm"
                         changedstress = value
                     Case "N/sq m(pa)"
-                        changedstress = value * 100000
+                        changedstress = value * 10000
                     Case "psi"
                         changedstress = value * 1.450377377
                     Case "psf"
@@ -108,9 +108,9 @@ Partial Public Class Unit
                         ' One square foot is 144 square inches, so 2 psi gives 288 psf.
                         changedstress = value * 144
                     Case "ksi"
-                        changedstress = value * 0.000000145037738
-                    Case "ksf"
                         changedstress = value * 0.001
+                    Case "ksf"
+                        changedstress = value * 0.144
                     Case "ton/sq in"
                         changedstress = value * 0.000446429
                     Case "ton/sq ft"
@@ -226,7 +226,7 @@ Partial Public Class Unit
             Case "ton/sq ft"
                 Select Case tos
                     Case "N/sq mm(Mpa)"
-                        changedstress = value * 10725178
+                        changedstress = value * 0.10725178
                     Case "N/sq cm"
                         changedstress = value * 10.72517801
                     Case "N/sq m(pa)"
@@ -346,7 +346,7 @@ Partial Public Class Unit
                         ' 1 cm is 10^-2 m, and (10^-2)^4 = 10^-8.
                         changedma = value * (10 ^ -8)
                     Case "Km^4"
-                        changedma = value * 1 * (10 ^ -16)
+                        changedma = value * 1 * (10 ^ -20)
                     Case "in^4"
                         changedma = value * 0.024025096
                     Case "ft^4"
@@ -446,7 +446,7 @@ Partial Public Class Unit
                     Case "m^4"
                         changedma = value * 0.699108962
                     Case "Km^4"
-                        changedma = value * 699109 * (10 ^ -13)
+                        changedma = value * 6.99109 * (10 ^ -13)
                     Case "in^4"
                         ' There are 36 inches to the yard, and 36^4 = 1,679,616.
                         changedma = value * 1679616

@@ -107,9 +107,9 @@ Partial Public Class Unit
                     Case "Kg/cu mm"
                         value1 = value * 1.01972 * 0.0000000001
                     Case "Kg/cu cm"
-                        value1 = value * 0.000000001
+                        value1 = value * 0.000000101971621
                     Case "Kg/cu m"
-                        value1 = value * 0.001
+                        value1 = value * 0.101971621
                     Case "Tonnes/cu mm"
                         value1 = value * 1.01972 * 0.0000000000001
                     Case "Tonnes/cu cm"
@@ -248,7 +248,7 @@ Partial Public Class Unit
                     Case "lb/cu in"
                         value1 = value * (36.127292 * (1000 * 1000.0))
                     Case "lb/cu ft"
-                        value1 = value * 6.242796058 * 10000000.0
+                        value1 = value * 6.242796058 * 10000000000.0
                     Case "Kips/cu in"
                         value1 = value * (36.127292 * 1000)
                     Case "Kips/cu ft"
@@ -361,7 +361,7 @@ Partial Public Class Unit
                     Case "Kg/cu mm"
                         value1 = value * 1.60185 * 0.00000001
                     Case "Kg/cu cm"
-                        value1 = value * 1.60185 * 0.00000001
+                        value1 = value * 1.60185 * 0.00001
                     Case "Kg/cu m"
                         value1 = value * 16.01846337
                     Case "Tonnes/cu mm"

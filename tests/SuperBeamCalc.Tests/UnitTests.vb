@@ -57,11 +57,24 @@ Public Class UnitTests
     End Sub
 
     <Fact>
-    Public Sub KsiConvertsAsAThousandPsi()
+    Public Sub FactorsAgreeWithTheReversePairAndTheirOwnRow()
         Dim u As Unit = unit
         Assert.Equal("2000 psi", Convert(u.btns, u.txtinst, u.cbfroms, u.cbtos, u.txtresst, "2", "ksi", "psi"))
         For Each pair As KeyValuePair(Of String, Double) In New Dictionary(Of String, Double) From {{"psf", 144000}, {"ksf", 144}, {"ton/sq in", 0.446429}, {"ton/sq ft", 64.2857}, {"millibar", 68947.57}, {"bar", 68.947573}}
             Assert.Equal(pair.Value, u.changestress(1, "ksi", pair.Key), 6)
+        Next
+        Dim stress As Func(Of Double, String, String, Double) = AddressOf u.changestress
+        Dim area As Func(Of Double, String, String, Double) = AddressOf u.changemomentarea
+        Dim density As Func(Of Double, String, String, Double) = AddressOf u.changedensity
+        Dim power As Func(Of Double, String, String, Double) = AddressOf u.changepower
+        For Each c As Tuple(Of Func(Of Double, String, String, Double), String, String, Double) In {
+                Tuple.Create(stress, "N/sq cm", "N/sq m(pa)", 10000.0), Tuple.Create(stress, "psi", "ksi", 0.001),
+                Tuple.Create(stress, "psi", "ksf", 0.144), Tuple.Create(stress, "ton/sq ft", "N/sq mm(Mpa)", 0.1072517801),
+                Tuple.Create(area, "cm^4", "Km^4", 1.0E-20), Tuple.Create(area, "yard^4", "Km^4", 6.99109E-13),
+                Tuple.Create(density, "N/cu m", "Kg/cu m", 0.101971621), Tuple.Create(density, "N/cu m", "Kg/cu cm", 1.01971621E-07),
+                Tuple.Create(density, "lb/cu ft", "Kg/cu cm", 1.60185E-05), Tuple.Create(density, "Tonnes/cu mm", "lb/cu ft", 62427960580.0),
+                Tuple.Create(power, "Kcal/h", "Erg/s", 11630000.0)}
+            Assert.Equal(1.0, c.Item1(1, c.Item2, c.Item3) / c.Item4, 6)
         Next
     End Sub
 
