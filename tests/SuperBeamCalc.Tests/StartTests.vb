@@ -97,6 +97,16 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub ExitYesOnAFreshStartClosesEveryForm()
+        Dim beam As Design_beam = Forms.Forms.Design_beam
+        beam.Show()
+        beam.ExitToolStripMenuItem.PerformClick()
+        Click(OpenForm(Of SURE)().btnyes)
+        Assert.Empty(Application.OpenForms)
+        Assert.False(beam.ntfSystemInfo.Visible)
+    End Sub
+
+    <Fact>
     Public Sub OptionsTakeEffectAsSelectABeamReadsThem()
         Dim options As Dialog1 = Forms.Forms.Dialog1
         options.ontop.Checked = True
