@@ -142,9 +142,9 @@ Partial Public Class Calci
         Private Const PlM As Double = 0.0000000217645
 #End Region
 
-#Region "Planck's Temperature (1.41679 * 10 ^ -32)"
+#Region "Planck's Temperature (1.41679 * 10 ^ 32)"
         Private Const sPlK As String = "Planck Temperature"
-        Private Const PlK As Double = 1.41679E-32
+        Private Const PlK As Double = 1.41679E+32
 #End Region
 
 #Region "Planck Time (5.39121 * 10 ^ -44)"
@@ -295,9 +295,9 @@ Partial Public Class Calci
         Private Const cb1OsS As Double = 29811.1
 #End Region
 
-#Region "Average Orbital Distance (2.279 * 10 ^ 11)"
+#Region "Average Orbital Distance (1.496 * 10 ^ 11)"
         Private Const scb1OdS As String = "Earth's Avg Distance from the Sun"
-        Private Const cb1OdS As Double = 227900000000
+        Private Const cb1OdS As Double = 149600000000
 #End Region
 
 #Region "Surface Gravity"
@@ -326,9 +326,9 @@ Partial Public Class Calci
         Private Const AvoC As Double = 6.0221415E+23
 #End Region
 
-#Region "Gas Constant (R) (2.2926362656872147 * 10 ^ -47)"
+#Region "Gas Constant (R) (8.314472)"
         Private Const sGasC As String = "Gas Constant"
-        Private Const GasC As Double = 2.2926362656872147E-47
+        Private Const GasC As Double = 8.314472
 #End Region
 
 #End Region

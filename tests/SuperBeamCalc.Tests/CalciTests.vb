@@ -71,6 +71,16 @@ Public Class CalciTests
     End Sub
 
     <Fact>
+    Public Sub ConstantsPickedInTheListShowTheirValues()
+        For Each pair As KeyValuePair(Of String, String) In New Dictionary(Of String, String) From {
+                {"Gas Constant", "8.314472"}, {"Planck Temperature", "1.41679E+32"}, {"Earth's Avg Distance from the Sun", "149600000000"}}
+            calci.c_listbox.SelectedItem = pair.Key
+            calci.Button2.PerformClick()
+            Assert.Equal(pair.Value, calci.c_txtValue.Text)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub DeleteClearLogsAndReturnDoWhatTheySay()
         Key("1", "2", "Delete")
         Assert.Equal("1", Input.Text)
@@ -137,5 +147,14 @@ Public Class CalciTests
         Assert.Throws(Of FormatException)(Function() eval("2#3"))
         Assert.Throws(Of FormatException)(Function() eval("sin 30"))
         Assert.Throws(Of DivideByZeroException)(Function() eval("5/0"))
+        ' A system's list after another's keeps none of the other's units.
+        For Each system As String In {"CGS", "FPS"}
+            Dim units(21) As String
+            units(0) = "MKS(SI)"
+            calc.UnitSystems(units)
+            units(0) = system
+            calc.UnitSystems(units)
+            Assert.Equal(Enumerable.Repeat("", 16), units.Skip(6))
+        Next
     End Sub
 End Class
