@@ -472,10 +472,9 @@ Partial Public Class Unit
     ''' factor 2.54 gives 12.7.
     ''' </summary>
     Public Sub calcnewunit()
-        ' Unlike Val elsewhere in this form, CDbl follows the current culture and throws
-        ' InvalidCastException on empty or non-numeric text. For example, "2,5" parses as 2.5
-        ' under a comma-decimal locale, where Val would give 2.
-        result = CDbl(txtinnew.Text) * CDbl(txtfac.Text)
+        ' As elsewhere in this form, Val reads the leading number, so empty or non-numeric text
+        ' counts as 0.
+        result = Val(txtinnew.Text) * Val(txtfac.Text)
         sR = result
         ' The result goes to a message box, not a text box, labelled with whatever unit text the
         ' user typed.

@@ -96,7 +96,7 @@ Partial Public Class Unit
 
     Private Sub UFlatButton3_ClickButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UFlatButton3.ClickButton
         calcnewunit()
-        nvalue = CDbl(txtinnew.Text)
+        nvalue = Val(txtinnew.Text)
         LogConversion("Own factor " & txtfac.Text, txtnew.Text, txtnewto.Text)
     End Sub
 

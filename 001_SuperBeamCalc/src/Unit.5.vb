@@ -25,7 +25,7 @@ Partial Public Class Unit
                     Case "kips-in" : solution = value * (0.00000885075)
                     Case "kips-ft" : solution = value * (0.000000737562)
                     Case "tons-in" : solution = value * (0.00000395123)
-                    Case "tons-ft" : solution = value * (0.000000329369)
+                    Case "tons-ft" : solution = value * (0.000000329269)
                 End Select
             Case "N-cm"
                 Select Case tomf

@@ -176,7 +176,7 @@ Partial Public Class Unit
                     Case "cu ft"
                         ans = value * 0.000578704
                     Case "cu miles"
-                        ans = value * 3.9147 * 1.0E-15
+                        ans = value * 3.93147 * 1.0E-15
                 End Select
             Case "cu ft"
 

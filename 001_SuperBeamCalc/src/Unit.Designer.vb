@@ -1130,7 +1130,7 @@ Partial Class Unit
         Me.cbtoma.FormattingEnabled = True
         Me.cbtoma.GridColor = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.cbtoma.GroupColor = System.Drawing.SystemColors.WindowText
-        Me.cbtoma.Items.AddRange(New Object() {"---S.I", "mm^4", "cm^4", "m^4", "Km^4", "---F.P.S", "mm^4", "cm^4", "m^4", "Km^4", "in^4", "ft^4", "---British", "yard^4", "mile^4"})
+        Me.cbtoma.Items.AddRange(New Object() {"---S.I", "mm^4", "cm^4", "m^4", "Km^4", "---F.P.S", "in^4", "ft^4", "---British", "yard^4", "mile^4"})
         Me.cbtoma.ItemSeparator1 = Global.Microsoft.VisualBasic.ChrW(44)
         Me.cbtoma.ItemSeparator2 = Global.Microsoft.VisualBasic.ChrW(38)
         Me.cbtoma.Location = New System.Drawing.Point(195, 100)
@@ -1147,7 +1147,7 @@ Partial Class Unit
         Me.cbfromma.FormattingEnabled = True
         Me.cbfromma.GridColor = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.cbfromma.GroupColor = System.Drawing.SystemColors.WindowText
-        Me.cbfromma.Items.AddRange(New Object() {"---S.I", "mm^4", "cm^4", "m^4", "Km^4", "---F.P.S", "mm^4", "cm^4", "m^4", "Km^4", "in^4", "ft^4", "---British", "yard^4", "mile^4"})
+        Me.cbfromma.Items.AddRange(New Object() {"---S.I", "mm^4", "cm^4", "m^4", "Km^4", "---F.P.S", "in^4", "ft^4", "---British", "yard^4", "mile^4"})
         Me.cbfromma.ItemSeparator1 = Global.Microsoft.VisualBasic.ChrW(44)
         Me.cbfromma.ItemSeparator2 = Global.Microsoft.VisualBasic.ChrW(38)
         Me.cbfromma.Location = New System.Drawing.Point(89, 100)

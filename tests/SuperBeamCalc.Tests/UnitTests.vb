@@ -67,13 +67,14 @@ Public Class UnitTests
         Dim area As Func(Of Double, String, String, Double) = AddressOf u.changemomentarea
         Dim density As Func(Of Double, String, String, Double) = AddressOf u.changedensity
         Dim power As Func(Of Double, String, String, Double) = AddressOf u.changepower
+        Dim volume As Func(Of Double, String, String, Double) = AddressOf u.changevolume
         For Each c As Tuple(Of Func(Of Double, String, String, Double), String, String, Double) In {
                 Tuple.Create(stress, "N/sq cm", "N/sq m(pa)", 10000.0), Tuple.Create(stress, "psi", "ksi", 0.001),
                 Tuple.Create(stress, "psi", "ksf", 0.144), Tuple.Create(stress, "ton/sq ft", "N/sq mm(Mpa)", 0.1072517801),
                 Tuple.Create(area, "cm^4", "Km^4", 1.0E-20), Tuple.Create(area, "yard^4", "Km^4", 6.99109E-13),
                 Tuple.Create(density, "N/cu m", "Kg/cu m", 0.101971621), Tuple.Create(density, "N/cu m", "Kg/cu cm", 1.01971621E-07),
                 Tuple.Create(density, "lb/cu ft", "Kg/cu cm", 1.60185E-05), Tuple.Create(density, "Tonnes/cu mm", "lb/cu ft", 62427960580.0),
-                Tuple.Create(power, "Kcal/h", "Erg/s", 11630000.0)}
+                Tuple.Create(power, "Kcal/h", "Erg/s", 11630000.0), Tuple.Create(volume, "cu in", "cu miles", 3.93147E-15)}
             Assert.Equal(1.0, c.Item1(1, c.Item2, c.Item3) / c.Item4, 6)
         Next
     End Sub
@@ -87,6 +88,10 @@ Public Class UnitTests
         Using boxes As New ModalWatcher
             Click(unit.UFlatButton3)
             Assert.Equal({" Result is: 12.7 cm"}, boxes.Messages)
+            ' An empty factor is read as 0, as the other tabs read an empty value.
+            unit.txtfac.Text = ""
+            Click(unit.UFlatButton3)
+            Assert.Equal(" Result is: 0 cm", boxes.Messages(1))
         End Using
     End Sub
 
