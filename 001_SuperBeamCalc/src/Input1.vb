@@ -179,16 +179,16 @@ Module Input1
     End Function
 
     ''' <summary>
-    ''' Also returns Integer, so "L = 10.6" yields 11 and "L = 10.5" yields 10.
+    ''' Unlike extractN it returns a Double, so "L = 10.6" yields 10.6.
     ''' </summary>
-    Function extractL(ByVal txt As String) As Integer
+    Function extractL(ByVal txt As String) As Double
         Dim word As String = CType(0, String)
         Dim num As Double
-        Dim ret As Integer
+        Dim ret As Double
 
         word = Mid(txt, 4, (Len(txt)))
         num = Val(word)
-        ret = CType(num, Integer)
+        ret = num
         Return ret
     End Function
 

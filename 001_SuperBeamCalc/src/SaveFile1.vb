@@ -46,9 +46,10 @@ Module SaveFile1
             Dim sWrite As String = ""
             Path = saveFileDialog1.FileName
             sWrite = sInputFile
-            ' The append flag adds to an existing file instead of replacing it.
-            My.Computer.FileSystem.WriteAllText(Path, sWrite, True)
+            ' An existing file is replaced, so it holds this one input.
+            My.Computer.FileSystem.WriteAllText(Path, sWrite, False)
         End If
+        saveFileDialog1.Dispose()
     End Sub
 
 End Module

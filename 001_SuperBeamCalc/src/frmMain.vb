@@ -568,9 +568,18 @@ Public Class frmMain
 
     ''' <summary>
     ''' AddCtrl fills the arrays that dimAllArr sized from n. The count is then locked so n cannot
-    ''' change after the boxes exist.
+    ''' change after the boxes exist. The boxes and labels of an earlier count come off the group
+    ''' first, or they would stay over the new ones.
     ''' </summary>
     Private Sub btnAddPL_ClickButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddPL.ClickButton
+        If txtP IsNot Nothing Then
+            For i As Integer = 0 To txtP.Length - 1
+                gbInput.Controls.Remove(txtP(i))
+                gbInput.Controls.Remove(txtx(i))
+            Next
+        End If
+        gbInput.Controls.Remove(lblP)
+        gbInput.Controls.Remove(lblx)
         getn()
         dimAllArr()
         AddCtrl()

@@ -34,8 +34,9 @@ Module savefile2
             Dim sWrite As String = ""
             Path = saveFileDialog1.FileName
             sWrite = sInputFile
-            ' Append mode creates the file if missing and otherwise adds to its end.
-            My.Computer.FileSystem.WriteAllText(Path, sWrite, True)
+            ' The file is created if missing and otherwise replaced.
+            My.Computer.FileSystem.WriteAllText(Path, sWrite, False)
         End If
+        saveFileDialog1.Dispose()
     End Sub
 End Module

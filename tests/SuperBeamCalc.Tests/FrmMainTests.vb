@@ -42,6 +42,10 @@ Public Class FrmMainTests
         Assert.False(beam.cbno.Enabled)
         Click(beam.UFlatButton1)
         Assert.True(beam.cbno.Enabled)
+        ' A new count's boxes replace the earlier ones: the group keeps txtL and two pairs.
+        beam.cbno.SelectedItem = "2"
+        Click(beam.btnAddPL)
+        Assert.Equal(5, beam.gbInput.Controls.OfType(Of TextBox)().Count())
     End Sub
 
     <Fact>
@@ -106,7 +110,7 @@ Public Class FrmMainTests
         End Using
         Assert.Equal({1.0, 2.5, 3.0}, Input1.extractData("P = 1, 2.5, 3" & vbCr))
         Assert.Equal({7.0}, Input1.extractData("P = 7"))
-        Assert.Equal(11, Input1.extractL("L = 10.6"))
+        Assert.Equal(10.6, Input1.extractL("L = 10.6"))
     End Sub
 
     <Fact>
@@ -117,6 +121,9 @@ Public Class FrmMainTests
             Using dialogs As New ModalWatcher With {.FileAnswer = file}
                 Click(beam.UFlatButton3)
                 Assert.Contains("    P = 10, 20" & vbCrLf, IO.File.ReadAllText(file))
+                ' Saved again over it, the file still holds one input.
+                Click(beam.UFlatButton3)
+                Assert.Single(Text.RegularExpressions.Regex.Matches(IO.File.ReadAllText(file), "End of File"))
             End Using
             CloseAll()
             beam.Dispose()

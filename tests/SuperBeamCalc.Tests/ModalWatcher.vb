@@ -12,6 +12,7 @@ Public Class ModalWatcher
     Public Answer As DialogResult = DialogResult.OK
     Public FileAnswer As String
     Private WithEvents Poll As New Timer With {.Interval = 50}
+    Private ReadOnly Answered As New HashSet(Of Form)
 
     Public Sub New()
         Poll.Start()
@@ -20,15 +21,12 @@ Public Class ModalWatcher
     Private Sub Poll_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Poll.Tick
         Dim flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If f.GetType().Name = "DialogForm" AndAlso f.Visible Then
+            If f.GetType().Name = "DialogForm" AndAlso f.Visible AndAlso Answered.Add(f) Then
                 Dim dialog As Object = f.GetType().GetField("owner", flags).GetValue(f)
                 Dim field As Func(Of String, Object) = Function(name) GetType(FileDialog).GetField(name, flags).GetValue(dialog)
-                If FileAnswer Is Nothing Then
-                    CType(field("cancelButton"), Button).PerformClick()
-                Else
-                    CType(field("fileNameComboBox"), ComboBox).Text = FileAnswer
-                    CType(field("openSaveButton"), Button).PerformClick()
-                End If
+                If FileAnswer IsNot Nothing Then CType(field("fileNameComboBox"), ComboBox).Text = FileAnswer
+                ' Pressed once this tick is over, so that the next tick answers a box it opens.
+                f.BeginInvoke(New MethodInvoker(AddressOf CType(field(If(FileAnswer Is Nothing, "cancelButton", "openSaveButton")), Button).PerformClick))
                 Continue For
             End If
             If f.GetType().Name <> "MessageBoxForm" Then Continue For
