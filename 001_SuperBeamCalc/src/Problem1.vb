@@ -52,6 +52,15 @@ Public Class Problem1
         z = Math.Abs(z)
     End Sub
 
+    ''' <summary>
+    ''' getval's CDbl needs a number in each of the five boxes; when one holds none, this says so.
+    ''' </summary>
+    Private Function InputIsNumeric() As Boolean
+        If IsNumeric(txtp1.Text) And IsNumeric(txtp2.Text) And IsNumeric(txtx.Text) And IsNumeric(txty.Text) And IsNumeric(txtz.Text) Then Return True
+        MessageBox.Show("Please Enter any Numeric values", "Invalid Input", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Return False
+    End Function
+
     Public Sub reactions()
         ' Takes moments about R2, where P1 acts at x+y+z, P2 at z and R1 at y+z. Example: pa =
         ' 10000, pb = 20000, x = 1, y = 2, z = 3 gives r1 = (60000 + 60000) / 5 = 24000 and r2 =
@@ -79,17 +88,17 @@ Public Class Problem1
         vb = r1 - pa
         vc = vb
         vc = Math.Round(vc, 3)
-        mb = -pa * x + r1 * x
+        mb = -pa * x + r1 * 0
         mb = Math.Round(mb, 3)
-        mc = -pa * (x + y) + r1 * (x + y)
+        mc = -pa * (x + y) + r1 * y
         mc = Math.Round(mc, 3)
     End Sub
 
     Public Sub seccc()
         vc = r1 - (pa + pb)
         vd = vc
-        mc = -pa * (x + y) + r1 * (y + z) - pb * z
-        md = mc = -pa * (x + y + z) + r1 * (y + z) - pb * z
+        mc = -pa * (x + y) + r1 * y
+        md = -pa * (x + y + z) + r1 * (y + z) - pb * z
         mc = Math.Round(mc, 3)
         md = Math.Round(md, 3)
     End Sub
@@ -117,8 +126,8 @@ Public Class Problem1
         Label1.Text = "m/ft"
         Label2.Text = "m/ft"
         Label3.Text = "m/ft"
-        Label4.Text = "kN/Psi"
-        Label5.Text = "kN/Psi"
+        Label4.Text = "kN/kilo lb"
+        Label5.Text = "kN/kilo lb"
         GroupBox3.Hide()
     End Sub
     Public Sub setscaletransSFD1()
@@ -149,9 +158,9 @@ Public Class Problem1
         ' vertical span zero.
         yy = pb * y
         yyy = -pb * y
-        world1 = New Matrix
-        world1.Scale((pic_bmd.Width - 2) / (xxx - xx), (-(pic_bmd.Height - 2)) / (yy - yyy))
-        world1.Translate(-xx, -(yy) / 2)
+        world2 = New Matrix
+        world2.Scale((pic_bmd.Width - 2) / (xxx - xx), (-(pic_bmd.Height - 2)) / (yy - yyy))
+        world2.Translate(-xx, -(yy) / 2)
     End Sub
 
     Public Sub setscaletransSFD2()
@@ -283,11 +292,14 @@ Public Class Problem1
     Public Sub GetBmpForSFD()
         ' Creates a fresh bitmap sized to the box at click time. Drawing goes through the Graphics
         ' made in setsheet, not through the PictureBox.
+        ' The last plot's bitmap goes, and its Graphics before it.
+        If bmpSFD IsNot Nothing Then sheetSFD.Dispose() : bmpSFD.Dispose()
         bmpSFD = New Bitmap(pic_sfd.Width, pic_sfd.Height)
         pic_sfd.Image = bmpSFD
     End Sub
 
     Public Sub GetBmpForBMD()
+        If bmpBMD IsNot Nothing Then sheetBMD.Dispose() : bmpBMD.Dispose()
         bmpBMD = New Bitmap(pic_bmd.Width, pic_bmd.Height)
         pic_bmd.Image = bmpBMD
     End Sub
@@ -301,11 +313,13 @@ Public Class Problem1
     Public Sub setsheetforSFD()
         sheetSFD = Graphics.FromImage(bmpSFD)
         ' Both setsheet methods replace the shared pen field. The plot methods change its colour,
-        ' so the pen ends with whatever colour the last plot set.
+        ' so the pen ends with whatever colour the last plot set. The pen it replaces is disposed.
+        If pen IsNot Nothing Then pen.Dispose()
         pen = New Pen(Color.DarkBlue)
     End Sub
     Public Sub setsheetforBMD()
         sheetBMD = Graphics.FromImage(bmpBMD)
+        If pen IsNot Nothing Then pen.Dispose()
         pen = New Pen(Color.DarkBlue)
     End Sub
 
@@ -319,13 +333,14 @@ Public Class Problem1
             um = " kN.m"
             ul = " m"
         ElseIf FPS.Checked = True Then
-            ureac = " Psi"
+            ureac = " kilo lb"
             um = " kilo lb.ft"
             ul = " ft"
         Else
             MessageBox.Show("You may not have entered correct sytem of units." & vbCrLf & "Please choose a single system of units", "Wrong Selection", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
+        If Not InputIsNumeric() Then Exit Sub
 
         GetBmpForSFD()
         GetBmpForBMD()
@@ -350,8 +365,8 @@ Public Class Problem1
     End Sub
 
     Private Sub UFlatButton2_ClickButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UFlatButton2.ClickButton
-        ' Only txtx is tested here. getval still needs numeric text in txtp1, txtp2, txty and
-        ' txtz.
+        ' txtx gets the balloon here; the other four boxes are checked by InputIsNumeric, as
+        ' getval needs numeric text in them too.
         If IsNumeric(txtx.Text) = False Then
             TT1.Style = CBalloonToolTip.ttStyleEnum.TTBalloon
             TT1.Icon = CBalloonToolTip.ttIconType.TTIconError
@@ -363,6 +378,7 @@ Public Class Problem1
             TT1.CreateToolTip(txtx.Handle.ToInt32)
             TT1.Show(0, txtx.Height - 1, txtx.Handle.ToInt32)
         Else
+            If Not InputIsNumeric() Then Exit Sub
             GetBmpForSFD()
             GetBmpForBMD()
             setsheetforSFD()
@@ -410,6 +426,9 @@ Public Class Problem1
         txty.Text = ""
         txtz.Text = ""
         UFlatButton2.Visible = True
+        UFlatButton3.Visible = False
+        btnAddPL.Visible = True
+        btnreset.Visible = False
     End Sub
     Private Sub CopyOutPut()
         No = 2
@@ -427,8 +446,8 @@ Public Class Problem1
 
     ''' <summary>
     ''' Fires on every change, including the clearing done by btnreset. Emptying a box therefore
-    ''' raises the balloon and, with chkmer checked, creates a fresh Agent and loads the character
-    ''' each time.
+    ''' raises the balloon and, with chkmer checked, shows the character, which the first such
+    ''' change creates and loads.
     ''' </summary>
     Private Sub txtx_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtx.TextChanged
         If IsNumeric(txtx.Text) = False Then
@@ -441,12 +460,14 @@ Public Class Problem1
             TT1.Show(0, txtx.Height - 1, txtx.Handle.ToInt32)
         End If
         If chkmer.Checked = True Then
-            agentController = New AgentObjects.Agent
-            With agentController
-                .Connected = True
-                .Characters.Load("merlin", "merlin.acs")
-                agentCharacter = .Characters("merlin")
-            End With
+            If agentController Is Nothing Then
+                agentController = New AgentObjects.Agent
+                With agentController
+                    .Connected = True
+                    .Characters.Load("merlin", "merlin.acs")
+                    agentCharacter = .Characters("merlin")
+                End With
+            End If
             With agentCharacter
                 .Show()
                 .Play("Write")
@@ -465,12 +486,14 @@ Public Class Problem1
             TT1.Show(0, txtp2.Height - 1, txtp2.Handle.ToInt32)
         End If
         If chkmer.Checked = True Then
-            agentController = New AgentObjects.Agent
-            With agentController
-                .Connected = True
-                .Characters.Load("merlin", "merlin.acs")
-                agentCharacter = .Characters("merlin")
-            End With
+            If agentController Is Nothing Then
+                agentController = New AgentObjects.Agent
+                With agentController
+                    .Connected = True
+                    .Characters.Load("merlin", "merlin.acs")
+                    agentCharacter = .Characters("merlin")
+                End With
+            End If
             With agentCharacter
                 .Show()
                 .Play("Write")
@@ -489,12 +512,14 @@ Public Class Problem1
             TT1.Show(0, txty.Height - 1, txty.Handle.ToInt32)
         End If
         If chkmer.Checked = True Then
-            agentController = New AgentObjects.Agent
-            With agentController
-                .Connected = True
-                .Characters.Load("merlin", "merlin.acs")
-                agentCharacter = .Characters("merlin")
-            End With
+            If agentController Is Nothing Then
+                agentController = New AgentObjects.Agent
+                With agentController
+                    .Connected = True
+                    .Characters.Load("merlin", "merlin.acs")
+                    agentCharacter = .Characters("merlin")
+                End With
+            End If
             With agentCharacter
                 .Show()
                 .Play("Write")
@@ -513,12 +538,14 @@ Public Class Problem1
             TT1.Show(0, txtp1.Height - 1, txtp1.Handle.ToInt32)
         End If
         If chkmer.Checked = True Then
-            agentController = New AgentObjects.Agent
-            With agentController
-                .Connected = True
-                .Characters.Load("merlin", "merlin.acs")
-                agentCharacter = .Characters("merlin")
-            End With
+            If agentController Is Nothing Then
+                agentController = New AgentObjects.Agent
+                With agentController
+                    .Connected = True
+                    .Characters.Load("merlin", "merlin.acs")
+                    agentCharacter = .Characters("merlin")
+                End With
+            End If
             With agentCharacter
                 .Show()
                 .Play("Write")
@@ -537,12 +564,14 @@ Public Class Problem1
             TT1.Show(0, txtz.Height - 1, txtz.Handle.ToInt32)
         End If
         If chkmer.Checked = True Then
-            agentController = New AgentObjects.Agent
-            With agentController
-                .Connected = True
-                .Characters.Load("merlin", "merlin.acs")
-                agentCharacter = .Characters("merlin")
-            End With
+            If agentController Is Nothing Then
+                agentController = New AgentObjects.Agent
+                With agentController
+                    .Connected = True
+                    .Characters.Load("merlin", "merlin.acs")
+                    agentCharacter = .Characters("merlin")
+                End With
+            End If
             With agentCharacter
                 .Show()
                 .Play("Write")
@@ -614,18 +643,20 @@ Public Class Problem1
     End Sub
 
     Private Sub btns_ClickButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btns.ClickButton
+        If Not InputIsNumeric() Then Exit Sub
         getval()
-        ' Values print in the internal thousand-scaled units, not divided by 1000. r1 is not
-        ' recomputed here and holds the value from the last reactions() call. Each point appears
-        ' twice, once just left and once just right of its load or support, ending with zero past
-        ' R2.
+        reactions()
+        ' Values print in the internal thousand-scaled units, not divided by 1000. r1 is worked
+        ' out again from the boxes as they stand. Each point appears twice, once just left and once
+        ' just right of its load or support, ending with zero past R2.
         txtS.Text = "Va = " & -pa & vbCrLf & "Vb = " & -pa & vbCrLf & "Vb = " & r1 - pa & vbCrLf & "Vc = " & r1 - pa & vbCrLf & "Vc = " & r1 - (pa + pb) & vbCrLf & "Vd = " & r1 - (pa + pb) & vbCrLf & "Vd = " & 0
     End Sub
 
     Private Sub btnm_ClickButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnm.ClickButton
+        If Not InputIsNumeric() Then Exit Sub
         getval()
-        ' r1 again comes from the last reactions() call, and the moments print in the internal
-        ' scaled units.
+        reactions()
+        ' r1 is again recomputed, and the moments print in the internal scaled units.
         TextBox1.Text = "Ma = 0" & vbCrLf & "Mb = " & -pa * x & vbCrLf & "Mc = " & -pa * (x + y) + r1 * y & vbCrLf & "Md = " & -pa * (x + y + z) + r1 * (y + z) - pb * z
     End Sub
 End Class

@@ -27,8 +27,9 @@ Public Class Problem3
     Sub reaction()
         ' Moments about R1 at x = 0, with R2 at d1 + d2, P1 at d1, P2 at the free end and w over
         ' the whole length L = d1 + d2 + d3. For P1 = 10, P2 = 5, d1 = 2, d2 = 2, d3 = 1 and w =
-        ' 1, R2 = 5 + 6.25 + 3.125 = 14.375. If d1 + d2 is zero the Double division gives Infinity
-        ' or NaN rather than an exception, so the Catch does not run.
+        ' 1, R2 = 5 + 6.25 + 3.125 = 14.375. If d1 + d2 is zero the Double division would give
+        ' Infinity or NaN rather than an exception, so it is thrown here for the Catch to report.
+        If d1 + d2 = 0 Then Throw New DivideByZeroException()
         r2 = (p1 * d1 / (d1 + d2)) + (p2 * (d1 + d2 + d3) / (d1 + d2)) + (w * ((d1 + d2 + d3) ^ 2) / (2 * (d1 + d2)))
         r2 = Math.Round(r2, 3)
         ' Vertical balance gives R1 as the total load less R2. With the numbers above, R1 = 20 -
@@ -41,14 +42,14 @@ Public Class Problem3
         ' Each section recomputes the reactions. It then relies on getval having already run.
         reaction()
         va = r1 - w * 0
-        Math.Round(va, 3)
+        va = Math.Round(va, 3)
         vb = r1 - w * d1
-        Math.Round(vb, 3)
+        vb = Math.Round(vb, 3)
         ma = r1 * 0 - w * 0 / 2
-        Math.Round(ma, 3)
+        ma = Math.Round(ma, 3)
         ' Section a-a runs from 0 to d1, left of P1. With the example, Mb = 11.25 - 2 = 9.25.
         mb = r1 * d1 - w * (d1 ^ 2) / 2
-        Math.Round(mb, 3)
+        mb = Math.Round(mb, 3)
         lblsecaa.Text = "Va = " & va & "" & ureac & vbCrLf & "Vb = " & vb & "" & ureac & vbCrLf & " Ma = " & ma & "" & um & vbCrLf & "Mb = " & mb & "" & um
 
     End Sub
@@ -61,15 +62,15 @@ Public Class Problem3
         reaction()
 
         vb = r1 - p1 - w * d1
-        Math.Round(vb, 3)
+        vb = Math.Round(vb, 3)
         vc = r1 - p1 - w * (d1 + d2)
-        Math.Round(vc, 3)
+        vc = Math.Round(vc, 3)
         mb = r1 * d1 - p1 * (d1 - d1) - w * (d1 ^ 2) / 2
-        Math.Round(mb, 3)
+        mb = Math.Round(mb, 3)
         ' Section b-b runs from d1 to d1 + d2. P1 acts with lever arm x - d1, which equals d2 at
         ' the far end.
         mc = r1 * (d1 + d2) - p1 * (d2) - w * (d2 + d1) ^ 2 / 2
-        Math.Round(mc, 3)
+        mc = Math.Round(mc, 3)
         lblsecbb.Text = "Vb = " & vb & "" & ureac & vbCrLf & "Vc = " & vc & "" & ureac & vbCrLf & "Mb = " & mb & "" & um & vbCrLf & "Mc = " & mc & "" & um
 
     End Sub
@@ -78,15 +79,16 @@ Public Class Problem3
         ' Section c-c lies on the overhang, from d1 + d2 to L, so R2 now counts. With the example,
         ' Vd = 5.625 - 10 + 14.375 - 5 = 5, which equals P2.
         vc = r1 - p1 + r2 - w * (d2 + d1)
-        Math.Round(vc, 3)
+        vc = Math.Round(vc, 3)
         vd = r1 - p1 + r2 - w * (d2 + d3 + d1)
         ' The R2 lever arm is zero at x = d1 + d2. With the example, Mc = -5.5, the same as -P2 *
         ' d3 - w * d3^2 / 2 taken from the free end.
         mc = r1 * (d1 + d2) - p1 * ((d1 + d2) - d1) + r2 * ((d1 + d2) - d1 - d2) - w * (d1 + d2) ^ 2 / 2
-        Math.Round(mc, 3)
+        mc = Math.Round(mc, 3)
         ' Md is the moment at the free end. With the example it comes to 28.125 - 30 + 14.375 -
         ' 12.5 = 0.
         md = r1 * (d1 + d2 + d3) - p1 * ((d1 + d2 + d3) - d1) + r2 * ((d1 + d2 + d3) - d1 - d2) - w * ((d1 + d2 + d3) ^ 2) / 2
+        md = Math.Round(md, 3)
         lblseccc.Text = "Vc = " & vc & "" & ureac & vbCrLf & "Vd = " & vd & "" & ureac & vbCrLf & " Mc = " & mc & "" & um & vbCrLf & "Md = " & md & "" & um
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

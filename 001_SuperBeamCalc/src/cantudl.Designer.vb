@@ -145,7 +145,7 @@ Partial Class cantudl
         Me.Name = "cantudl"
         Me.Text = "Uniformly distributed cantilever beam            For Testing and Evaluation only"
         Me.ToolTip1.SetToolTip(Me, "Uniformly distributed cantilever beam(For Testing and Evaluation only)")
-        Me.WindowState = System.Windows.Forms.FormWindowState.Minimized
+        Me.WindowState = System.Windows.Forms.FormWindowState.Normal
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()

@@ -36,8 +36,8 @@ Public Class probb4
     End Sub
 
     Function CapsLockOff() As Boolean
-        Dim intRet As Short
-        CapsLockOff = (intRet = 1 Or intRet = -127)
+        ' The key state is read for Caps Lock; True when it is not toggled on.
+        CapsLockOff = Not Control.IsKeyLocked(Keys.CapsLock)
     End Function
 
     Private Sub probb4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

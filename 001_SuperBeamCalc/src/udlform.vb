@@ -72,7 +72,7 @@ Public Class udlform
 
     Private Sub txtw_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtw.TextChanged
         ' An empty or non-numeric entry disables both calculate buttons, even the one that never
-        ' reads this box.
+        ' reads this box. A valid one enables each button whose other boxes hold numbers too.
         If (Not IsNumeric(txtw.Text)) Then
             TT1.Style = CBalloonToolTip.ttStyleEnum.TTBalloon
             TT1.Icon = CBalloonToolTip.ttIconType.TTIconError
@@ -86,8 +86,8 @@ Public Class udlform
 
 
         Else
-            UFlatButton1.Enabled = True
-            btncalc.Enabled = True
+            UFlatButton1.Enabled = IsNumeric(txtl.Text) And IsNumeric(txtx.Text)
+            btncalc.Enabled = IsNumeric(txtl.Text)
         End If
     End Sub
 
@@ -106,8 +106,8 @@ Public Class udlform
 
 
         Else
-            UFlatButton1.Enabled = True
-            btncalc.Enabled = True
+            UFlatButton1.Enabled = IsNumeric(txtw.Text) And IsNumeric(txtx.Text)
+            btncalc.Enabled = IsNumeric(txtw.Text)
         End If
 
     End Sub
@@ -126,8 +126,8 @@ Public Class udlform
 
 
         Else
-            UFlatButton1.Enabled = True
-            btncalc.Enabled = True
+            UFlatButton1.Enabled = IsNumeric(txtw.Text) And IsNumeric(txtl.Text)
+            btncalc.Enabled = IsNumeric(txtw.Text) And IsNumeric(txtl.Text)
         End If
     End Sub
 

@@ -448,7 +448,7 @@ Partial Class uvlform
         Me.Controls.Add(Me.GroupBox1)
         Me.Name = "uvlform"
         Me.Text = "Uniformly Varying Load Calculation                   For Testing and Evaluation Only"
-        Me.WindowState = System.Windows.Forms.FormWindowState.Minimized
+        Me.WindowState = System.Windows.Forms.FormWindowState.Normal
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
         Me.GroupBox2.ResumeLayout(False)

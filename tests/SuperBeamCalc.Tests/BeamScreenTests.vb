@@ -39,6 +39,9 @@ Public Class BeamScreenTests
         Assert.Equal("3 m", p.Labelz.Text)
         Assert.Contains(Color.Aqua.ToArgb(), Colours(p.pic_sfd.Image))
         Assert.Contains(Color.Snow.ToArgb(), Colours(p.pic_bmd.Image))
+        ' The shear diagram is scaled by the shear range, r1 + P1 = 34 kN: its 24 kN from -10 to
+        ' 14 take 24 / 34 of the picture's height.
+        Assert.Equal(24 / 34 * (p.pic_sfd.Height - 2), CType(Field(p, "SFD"), Drawing2D.GraphicsPath).GetBounds().Height, 1)
         Click(p.btns)
         Assert.StartsWith("Va = -10000" & vbCrLf, p.txtS.Text)
         Click(p.btnm)
@@ -77,6 +80,11 @@ Public Class BeamScreenTests
         Using boxes As New ModalWatcher
             Click(p.btnAddPL)
             Assert.StartsWith("You may not have entered correct sytem of units.", boxes.Messages.Single())
+            ' With units but an empty box, Reactions says so too.
+            p.si.Checked = True
+            p.txtz.Text = ""
+            Click(p.btnAddPL)
+            Assert.Equal("Please Enter any Numeric values", boxes.Messages(1))
         End Using
         Assert.False(p.GroupBox3.Visible)
         p.txty.Text = "two"
@@ -117,6 +125,7 @@ Public Class BeamScreenTests
         beam.Show()
         Click(beam.PictureBox4)
         Dim units As probb4 = Forms.Forms.probb4
+        Assert.Equal("Caps Lock is Off", Balloon(units).ToolTipTitle)
         units.TXT1.Text = "SI"
         units.OK_Button.PerformClick()
         Assert.False(units.Visible)
@@ -187,6 +196,10 @@ Public Class BeamScreenTests
         udl.Show()
         udl.txtw.Text = "ten"
         Assert.Equal("Invalid Input", Balloon(udl).ToolTipTitle)
+        Assert.False(udl.btncalc.Enabled)
+        ' A valid load leaves Calculate off while the length is still text.
+        udl.txtl.Text = "six"
+        udl.txtw.Text = "10"
         Assert.False(udl.btncalc.Enabled)
         Dim cudl As cantudl = Forms.Forms.cantudl
         cudl.Show()
