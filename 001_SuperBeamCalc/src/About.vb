@@ -87,6 +87,8 @@ Public Class About
         Dim grad As New Drawing2D.LinearGradientBrush(pt1, pt2, Color.Blue, Me.BackColor)
         grfx.DrawString(str, font, grad, pointCenter)
         grfx.Dispose()
+        font.Dispose()
+        grad.Dispose()
 
         ' Change the gradient.
         currentGradientShift += gradiantStep

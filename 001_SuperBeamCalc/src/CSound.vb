@@ -17,6 +17,10 @@ Public Class CSound
             (ByVal wavestr As String, ByVal hMod As IntPtr, _
             ByVal dwFlags As Integer) As Boolean
 
+    'The wave image playing now, pinned until the next one replaces it, as playback reads it after
+    'PlaySound returns.
+    Private Shared playing As Runtime.InteropServices.GCHandle
+
     '***************************
     'PlayWavResource
     '
@@ -41,9 +45,14 @@ Public Class CSound
             Dim data(fh.Length) As Byte
             fh.Read(data, 0, Int(fh.Length))
             ' SND_ASYNC returns at once, and SND_MEMORY makes PlaySound treat data as a whole wave
-            ' image in memory.
+            ' image in memory, so data stays pinned while it plays. The sound before it is stopped
+            ' by this call, and only then released.
+            Dim previous As Runtime.InteropServices.GCHandle = playing
+            playing = Runtime.InteropServices.GCHandle.Alloc(data, Runtime.InteropServices.GCHandleType.Pinned)
             PlaySound(data, IntPtr.Zero, SND_ASYNC Or SND_MEMORY)
+            If previous.IsAllocated Then previous.Free()
         End If
+        fh.Close()
     End Function
 
     '***************************

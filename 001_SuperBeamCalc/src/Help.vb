@@ -12,7 +12,8 @@ Public Class Help
         If Not path = String.Empty Then
             Try
                 If System.IO.File.Exists(path) Then
-                    Me.WebBrowser1.DocumentStream = System.IO.File.OpenRead(path)
+                    ' Read into memory, so the file is not left open.
+                    Me.WebBrowser1.DocumentStream = New System.IO.MemoryStream(System.IO.File.ReadAllBytes(path))
                     Me.WebBrowser1.Url = New System.Uri(path)
                 Else
                     MessageBox.Show("The browser could not navigate to " + path + ".", Me.Text)

@@ -514,6 +514,9 @@ Public Class OzProgressBar
             Dim _sf As StringFormat
             Dim _startPos As Integer, _endPos As Integer
             Dim _yPos As Integer, _xPos As Integer
+            ' The pen and brushes of a paint are disposed with its bitmap at the end.
+            Dim _pen As New Pen(_BarColor), _brush As New SolidBrush(_BarColor)
+            Dim _textBrush As New SolidBrush(Me.ForeColor), _promptBrush As New SolidBrush(_PromptTextColor)
 
             'set up the graphics object
             _bmp = New Bitmap(Me.Width, Me.Height)
@@ -537,10 +540,10 @@ Public Class OzProgressBar
             _rect = New Rectangle(0, 0, _bmp.Width, _bmp.Height)
 
             'retrieve the range in values
-            _range = Math.Abs(_Maximum) + Math.Abs(_Minimum)
+            _range = _Maximum - _Minimum
 
             'calculate the percentage
-            _ActualPercentage = (_Value + (Math.Abs(_Minimum))) / _range
+            _ActualPercentage = (_Value - _Minimum) / _range
 
             'calculate the width to be drawn
             _width = _bmp.Width * _ActualPercentage
@@ -549,12 +552,12 @@ Public Class OzProgressBar
             _rect2 = New Rectangle(1, 1, _width, _bmp.Height - 2)
 
             'check if we can safely draw the bar
-            If _ActualPercentage > 0 Then
-                ' The filled width is the control width times the fraction (Value + |Minimum|) /
-                ' (|Maximum| + |Minimum|), converted to Integer by rounding. For example, Minimum
+            If _width > 0 Then
+                ' The filled width is the control width times the fraction (Value - Minimum) /
+                ' (Maximum - Minimum), converted to Integer by rounding. For example, Minimum
                 ' -50, Maximum 50 and Value 0 give 0.5. Width 313 at 40% gives 125, but 313 at
-                ' 0.1% gives 0. Skipping the zero width keeps the gradient brushes from being
-                ' built on an empty rectangle, which would throw.
+                ' 0.1% gives 0, which draws as the empty track below. Skipping the zero width keeps
+                ' the gradient brushes from being built on an empty rectangle, which would throw.
                 If _width > 0 Then
                     'draw the bar
                     Select Case _BarType
@@ -570,7 +573,7 @@ Public Class OzProgressBar
                             End If
 
                         Case BarTypeConstants.Solid
-                            _g.FillRectangle(New SolidBrush(_BarColor), _rect2)
+                            _g.FillRectangle(_brush, _rect2)
 
                         Case BarTypeConstants.Segmented
                             ' Each segment is as wide as the control is tall, with 70% of it
@@ -580,24 +583,26 @@ Public Class OzProgressBar
                             _barWidth = _bmp.Height
                             For _idx As Integer = 0 To _width / _barWidth - 1
                                 _rect2 = New Rectangle(_idx * _barWidth, 2, _barWidth * 0.7, _bmp.Height - 2)
-                                _g.FillRectangle(New SolidBrush(_BarColor), _rect2)
+                                _g.FillRectangle(_brush, _rect2)
                             Next
 
                         Case BarTypeConstants.Gradient
                             ' The gradient spans only the filled part, so its right edge is full
                             ' BarColor at any percentage.
-                            _g.FillRectangle(New LinearGradientBrush(_rect2, Me.BackColor, _BarColor, LinearGradientMode.Horizontal), _rect2)
+                            Dim _grad As New LinearGradientBrush(_rect2, Me.BackColor, _BarColor, LinearGradientMode.Horizontal)
+                            _g.FillRectangle(_grad, _rect2)
+                            _grad.Dispose()
 
                         Case BarTypeConstants.Bar
                             ' Only one block of BarWidth pixels is drawn, its right edge at the
                             ' fill position. Near the start its left edge is negative and the part
                             ' left of the control is clipped.
                             _rect2 = New Rectangle(_width - Me._BarWidth, 2, Me._BarWidth, _bmp.Height - 2)
-                            _g.FillRectangle(New SolidBrush(_BarColor), _rect2)
+                            _g.FillRectangle(_brush, _rect2)
 
                         Case BarTypeConstants.Bar3D
                             _rect2 = New Rectangle(_width - Me._BarWidth, 2, Me._BarWidth, _bmp.Height - 2)
-                            _g.FillRectangle(New SolidBrush(_BarColor), _rect2)
+                            _g.FillRectangle(_brush, _rect2)
                             ControlPaint.DrawBorder3D(_g, _rect2, Border3DStyle.RaisedOuter)
 
                         Case BarTypeConstants.Wave
@@ -607,19 +612,19 @@ Public Class OzProgressBar
                             ' to the right edge.
                             If _ActualPercentage = 1 Then
                                 'if we hit the top, don't waste time drawing the straigh line
-                                _g.DrawLine(New Pen(_BarColor), New PointF(2, _bmp.Height / 2), New PointF(_bmp.Width, _bmp.Height / 2))
+                                _g.DrawLine(_pen, New PointF(2, _bmp.Height / 2), New PointF(_bmp.Width, _bmp.Height / 2))
                             Else
                                 'draw the straight lines and the wave (as many as possible)
-                                _g.DrawLine(New Pen(_BarColor), New PointF(2, _bmp.Height / 2), New PointF(_width - 5, _bmp.Height / 2))
-                                _g.DrawLine(New Pen(_BarColor), New PointF(_width - 5, _bmp.Height / 2), New PointF(_width - 2, _bmp.Height - 3))
-                                _g.DrawLine(New Pen(_BarColor), New PointF(_width - 2, _bmp.Height - 3), New PointF(_width + 2, 3))
-                                _g.DrawLine(New Pen(_BarColor), New PointF(_width + 2, 3), New PointF(_width + 5, _bmp.Height / 2))
-                                _g.DrawLine(New Pen(_BarColor), New PointF(_width + 5, _bmp.Height / 2), New PointF(_bmp.Width, _bmp.Height / 2))
+                                _g.DrawLine(_pen, New PointF(2, _bmp.Height / 2), New PointF(_width - 5, _bmp.Height / 2))
+                                _g.DrawLine(_pen, New PointF(_width - 5, _bmp.Height / 2), New PointF(_width - 2, _bmp.Height - 3))
+                                _g.DrawLine(_pen, New PointF(_width - 2, _bmp.Height - 3), New PointF(_width + 2, 3))
+                                _g.DrawLine(_pen, New PointF(_width + 2, 3), New PointF(_width + 5, _bmp.Height / 2))
+                                _g.DrawLine(_pen, New PointF(_width + 5, _bmp.Height / 2), New PointF(_bmp.Width, _bmp.Height / 2))
                             End If
 
                         Case BarTypeConstants.BlinkingMovablePoint
                             'draw the line
-                            _g.DrawLine(New Pen(_BarColor), New PointF(2, _bmp.Height / 2), New PointF(_bmp.Width, _bmp.Height / 2))
+                            _g.DrawLine(_pen, New PointF(2, _bmp.Height / 2), New PointF(_bmp.Width, _bmp.Height / 2))
 
                             'set up the movable point
                             Dim _halfHeight As Integer = _bmp.Height - 15
@@ -653,11 +658,12 @@ Public Class OzProgressBar
                             pgb.CenterColor = Color.White
                             pgb.SurroundColors = New Color() {_BarColor}
                             _g.FillRectangle(pgb, _rect2)
-                            _g.DrawEllipse(New Pen(_BarColor), _rect2)
+                            _g.DrawEllipse(_pen, _rect2)
+                            pgb.Dispose() : gp.Dispose()
 
                         Case BarTypeConstants.MovablePoint
                             'draw the line
-                            _g.DrawLine(New Pen(_BarColor), New PointF(2, _bmp.Height / 2), New PointF(_bmp.Width, _bmp.Height / 2))
+                            _g.DrawLine(_pen, New PointF(2, _bmp.Height / 2), New PointF(_bmp.Width, _bmp.Height / 2))
 
                             'set up the movable point
                             Dim _halfHeight As Integer = _bmp.Height - 15
@@ -672,7 +678,8 @@ Public Class OzProgressBar
                             pgb.CenterColor = Color.White
                             pgb.SurroundColors = New Color() {_BarColor}
                             _g.FillRectangle(pgb, _rect2)
-                            _g.DrawEllipse(New Pen(_BarColor), _rect2)
+                            _g.DrawEllipse(_pen, _rect2)
+                            pgb.Dispose() : gp.Dispose()
 
                         Case BarTypeConstants.MovablePoint3D
                             'draw horizontal 3D part
@@ -699,9 +706,12 @@ Public Class OzProgressBar
                             Dim _rect3D2 As New Rectangle(1, _bmp.Height / 2, _width, _bmp.Height - 2)
 
                             'draw the top part double-color filled (from top to bottom)
-                            _g.FillRectangle(New LinearGradientBrush(_rect3D1, _colort, _colorb, LinearGradientMode.Vertical), _rect3D1)
+                            Dim _gradTop As New LinearGradientBrush(_rect3D1, _colort, _colorb, LinearGradientMode.Vertical)
+                            _g.FillRectangle(_gradTop, _rect3D1)
                             'draw the bottom part double-color filled (from bottom to top)
-                            _g.FillRectangle(New LinearGradientBrush(_rect3D2, _colorb, _colort, LinearGradientMode.Vertical), _rect3D2)
+                            Dim _gradBottom As New LinearGradientBrush(_rect3D2, _colorb, _colort, LinearGradientMode.Vertical)
+                            _g.FillRectangle(_gradBottom, _rect3D2)
+                            _gradTop.Dispose() : _gradBottom.Dispose()
                         ' Two LED images, grey and BarColor, are rendered once per paint and
                         ' stamped into cells of height - 5 pixels. Each image is 4 pixels smaller
                         ' than its cell and inset by 2.
@@ -752,6 +762,8 @@ Public Class OzProgressBar
                                 _rect2 = New Rectangle(_idx * _sz + 2, _yPos + 2, _sz - 4, _sz - 4)
                                 _g.DrawImage(_bmp2, _rect2)
                             Next
+                            pgb.Dispose() : gp.Dispose() : pgb2.Dispose() : gp2.Dispose()
+                            _g1.Dispose() : _g2.Dispose() : _bmp1.Dispose() : _bmp2.Dispose()
 
                         ' Cells are height - 3 pixels with square tiles 4 pixels smaller. A
                         ' rectangular path makes the shading fill the whole square, and the tile
@@ -772,7 +784,7 @@ Public Class OzProgressBar
                             pgb2.CenterColor = Color.White
                             pgb2.SurroundColors = New Color() {_BarColor}
                             _g1.FillRectangle(pgb2, rect2)
-                            _g1.DrawRectangle(New Pen(_BarColor), rect2)
+                            _g1.DrawRectangle(_pen, rect2)
 
                             'draw the solid segments
                             _yPos = 1
@@ -781,10 +793,11 @@ Public Class OzProgressBar
                                 _rect2 = New Rectangle(_idx * _sz + 2, _yPos + 2, _sz - 4, _sz - 4)
                                 _g.DrawImage(_bmp1, _rect2)
                             Next
+                            pgb2.Dispose() : gp2.Dispose() : _g1.Dispose() : _bmp1.Dispose()
                     End Select
                 End If
             Else
-                ' At zero only the empty track is drawn. RoundedSolid, Solid, Segmented,
+                ' At zero width only the empty track is drawn. RoundedSolid, Solid, Segmented,
                 ' Segmented3D, Gradient, Bar, Bar3D and BlinkingMovablePoint draw nothing here.
                 Select Case _BarType
                     Case BarTypeConstants.WindowsStandard
@@ -805,10 +818,11 @@ Public Class OzProgressBar
                             pgb.CenterColor = Color.White
                             pgb.SurroundColors = New Color() {SystemColors.GrayText}
                             _g.FillRectangle(pgb, rect)
+                            pgb.Dispose() : gp.Dispose()
                         Next
                     Case BarTypeConstants.Wave, BarTypeConstants.MovablePoint
                         'draw the line
-                        _g.DrawLine(New Pen(_BarColor), New PointF(2, _bmp.Height / 2), New PointF(_bmp.Width, _bmp.Height / 2))
+                        _g.DrawLine(_pen, New PointF(2, _bmp.Height / 2), New PointF(_bmp.Width, _bmp.Height / 2))
                     Case BarTypeConstants.MovablePoint3D
                         'draw horizontal 3D part
                         Dim _Rect3D1 As Rectangle
@@ -858,7 +872,7 @@ Public Class OzProgressBar
                 ' The format is filled by a plain Replace of "{0}", not String.Format, so other
                 ' braces print as they are. The number is rounded to a whole percent, so 0.4 shows
                 ' as 40.
-                _g.DrawString(_PercentageDisplay.Replace("{0}", (_ActualPercentage * 100).ToString("0")), Me.Font, New SolidBrush(Me.ForeColor), _rectF, _sf)
+                _g.DrawString(_PercentageDisplay.Replace("{0}", (_ActualPercentage * 100).ToString("0")), Me.Font, _textBrush, _rectF, _sf)
             End If
             If _ShowValue Then
                 Select Case _ValuePosition
@@ -869,7 +883,7 @@ Public Class OzProgressBar
                     Case PositionConstants.Right
                         _sf.Alignment = StringAlignment.Far
                 End Select
-                _g.DrawString(_ValueDisplay.Replace("{0}", _Value), Me.Font, New SolidBrush(Me.ForeColor), _rectF, _sf)
+                _g.DrawString(_ValueDisplay.Replace("{0}", _Value), Me.Font, _textBrush, _rectF, _sf)
             End If
             If _ShowText And _TextIsVisible Then
                 Select Case _TextPosition
@@ -880,11 +894,13 @@ Public Class OzProgressBar
                     Case PositionConstants.Right
                         _sf.Alignment = StringAlignment.Far
                 End Select
-                _g.DrawString(_PromptText, Me.Font, New SolidBrush(_PromptTextColor), _rectF, _sf)
+                _g.DrawString(_PromptText, Me.Font, _promptBrush, _rectF, _sf)
             End If
 
             'paint the control
             e.Graphics.DrawImage(_bmp, 0, 0)
+            _pen.Dispose() : _brush.Dispose() : _textBrush.Dispose() : _promptBrush.Dispose()
+            _g.Dispose() : _bmp.Dispose()
         Catch ex As Exception
 
         End Try

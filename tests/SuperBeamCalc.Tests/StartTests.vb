@@ -215,6 +215,15 @@ Public Class StartTests
                 Dim filled As Boolean = Enumerable.Range(1, CInt(bar.Width * 0.6) - 2).Any(Function(px) Enumerable.Range(1, bar.Height - 2).Any(Function(py) bmp.GetPixel(px, py).ToArgb() <> bar.BackColor.ToArgb()))
                 Assert.True(filled, type.ToString)
             Next
+            ' The fraction counts from Minimum: 10 to 20 at 10 is 0, and at 15 half.
+            bar.Value = 15
+            bar.Maximum = 20
+            bar.Minimum = 10
+            For Each pair As Integer() In {New Integer() {10, 0}, New Integer() {15, 50}}
+                bar.Value = pair(0)
+                bar.DrawToBitmap(New Bitmap(bar.Width, bar.Height), New Rectangle(0, 0, bar.Width, bar.Height))
+                Assert.Equal(pair(1), bar.ActualPercentage, 6)
+            Next
         End Using
     End Sub
 End Class
