@@ -126,8 +126,8 @@ Public Class Problem1
         Label1.Text = "m/ft"
         Label2.Text = "m/ft"
         Label3.Text = "m/ft"
-        Label4.Text = "kN/kilo lb"
-        Label5.Text = "kN/kilo lb"
+        Label4.Text = "kN/kips"
+        Label5.Text = "kN/kips"
         GroupBox3.Hide()
     End Sub
     Public Sub setscaletransSFD1()
@@ -145,8 +145,9 @@ Public Class Problem1
         world1.Scale((pic_sfd.Width - 2) / (xxx - xx), (-(pic_sfd.Height - 2)) / (yy - yyy))
         ' Matrix.Translate prepends by default, so the shift is applied in world units before
         ' scaling and world x = -5 lands on pixel 0. Example: x + y + z = 6 on a 406-px box gives
-        ' 404 / 14, about 28.9 px per unit.
-        world1.Translate(-xx, -(yy) / 2)
+        ' 404 / 14, about 28.9 px per unit. The full yy puts r1 at the top edge, so the shear up to
+        ' r1 - P1 stays inside the box.
+        world1.Translate(-xx, -(yy))
     End Sub
 
     Public Sub setscaletransBMD1()
@@ -333,7 +334,7 @@ Public Class Problem1
             um = " kN.m"
             ul = " m"
         ElseIf FPS.Checked = True Then
-            ureac = " kilo lb"
+            ureac = " kips"
             um = " kilo lb.ft"
             ul = " ft"
         Else

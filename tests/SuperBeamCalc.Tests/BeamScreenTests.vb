@@ -40,8 +40,10 @@ Public Class BeamScreenTests
         Assert.Contains(Color.Aqua.ToArgb(), Colours(p.pic_sfd.Image))
         Assert.Contains(Color.Snow.ToArgb(), Colours(p.pic_bmd.Image))
         ' The shear diagram is scaled by the shear range, r1 + P1 = 34 kN: its 24 kN from -10 to
-        ' 14 take 24 / 34 of the picture's height.
-        Assert.Equal(24 / 34 * (p.pic_sfd.Height - 2), CType(Field(p, "SFD"), Drawing2D.GraphicsPath).GetBounds().Height, 1)
+        ' 14 take 24 / 34 of the picture's height, inside it.
+        Dim sfd As RectangleF = CType(Field(p, "SFD"), Drawing2D.GraphicsPath).GetBounds()
+        Assert.Equal(24 / 34 * (p.pic_sfd.Height - 2), sfd.Height, 1)
+        Assert.InRange(sfd.Top, 0, p.pic_sfd.Height - sfd.Height)
         Click(p.btns)
         Assert.StartsWith("Va = -10000" & vbCrLf, p.txtS.Text)
         Click(p.btnm)
