@@ -7,7 +7,7 @@ Imports System.Threading
 ''' </summary>
 Public Module Ui
     ''' <summary>Where the README starts the program: Help reads ..\..\help.htm from it.</summary>
-    Public ReadOnly StartFolder As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "001_SuperBeamCalc", "src", "bin", "Debug"))
+    Public ReadOnly StartFolder As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "SuperBeamCalc", "bin", "Debug"))
 
     Private Const Hidden As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
 
