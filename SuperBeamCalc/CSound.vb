@@ -32,7 +32,7 @@ Public Class CSound
     Public Shared Function PlayWavResource(ByVal wav As String)
         Dim fh As IO.Stream
         ' Manifest resources are looked up as the assembly name, a dot, then wav.
-        Dim rn As String = Reflection.Assembly.GetExecutingAssembly.GetName.Name.ToString()
+        Dim rn As String = Reflection.Assembly.GetExecutingAssembly.GetName.Name
 
         'Get the wav file from the resource.
         fh = System.Reflection.Assembly.GetExecutingAssembly().GetManifestResourceStream( _

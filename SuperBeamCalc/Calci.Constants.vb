@@ -32,12 +32,12 @@ Partial Public Class Calci
         ''' well as what they get back.
         ''' </summary>
         Private Const sPi As String = "Pi"
-        Private Const Pi As Double = 3.141592653589793
+        Private Const Pi As Double = Math.PI
 #End Region
 
 #Region "Natural Logarithm (2.7182818284590450)"
         Private Const sNlog As String = "Natural Logarithm"
-        Private Const NLog As Double = 2.718281828459045
+        Private Const NLog As Double = Math.E
 #End Region
 
 #Region "Euler's Constant (0.5772156649015329)"

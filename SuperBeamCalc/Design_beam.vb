@@ -167,12 +167,9 @@ Public Class Design_beam
     Private Sub Design_beam_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         If mybool = True Then
-            Dim Cancel As Boolean = eventArgs.Cancel
-            Dim CloseReason As System.Windows.Forms.CloseReason = eventArgs.CloseReason
             ' The balloon shows for 2000 ms. It tells the user the close was turned into a hide.
             tt.ShowNotifyBalloonTip("Beam Analysis Tool" + vbCrLf + "You can access it later.", "BAT Closing stopped!", CBalloonToolTipNotify.enumIconType.ICON_INFO, 2000)
-            Cancel = True
-            eventArgs.Cancel = Cancel
+            eventArgs.Cancel = True
             Me.Hide()
             mybool = False
         Else

@@ -138,7 +138,7 @@ Module Input1
     End Function
 
     Function extractData(ByVal txt As String) As Double()
-        Dim word As String = CType(0, String)
+        Dim word As String
         Dim UserV() As Double
         Dim index As Integer
 
@@ -166,30 +166,26 @@ Module Input1
     End Function
 
     Function extractN(ByVal txt As String) As Integer
-        Dim word As String = CType(0, String)
+        Dim word As String
         Dim num As Double
-        Dim ret As Integer
 
         word = Mid(txt, 4, (Len(txt)))
         num = Val(word)
         ' Conversion to Integer rounds to the nearest whole number, with halves going to even. For
         ' example, 2.6 gives 3.
-        ret = CType(num, Integer)
-        Return ret
+        Return CType(num, Integer)
     End Function
 
     ''' <summary>
     ''' Unlike extractN it returns a Double, so "L = 10.6" yields 10.6.
     ''' </summary>
     Function extractL(ByVal txt As String) As Double
-        Dim word As String = CType(0, String)
+        Dim word As String
         Dim num As Double
-        Dim ret As Double
 
         word = Mid(txt, 4, (Len(txt)))
         num = Val(word)
-        ret = num
-        Return ret
+        Return num
     End Function
 
     Private Sub open()

@@ -513,7 +513,7 @@ Public Class OzProgressBar
             Dim _rect2 As Rectangle
             Dim _sf As StringFormat
             Dim _startPos As Integer, _endPos As Integer
-            Dim _yPos As Integer, _xPos As Integer
+            Dim _yPos As Integer
             ' The pen and brushes of a paint are disposed with its bitmap at the end.
             Dim _pen As New Pen(_BarColor), _brush As New SolidBrush(_BarColor)
             Dim _textBrush As New SolidBrush(Me.ForeColor), _promptBrush As New SolidBrush(_PromptTextColor)
