@@ -209,10 +209,6 @@ Public Class About
 
     End Sub
     Private Sub About_MouseDown(ByVal sender As Object, ByVal EventArgs As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
-        Dim Button As Short = EventArgs.Button \ &H100000
-        Dim Shift As Short = Control.ModifierKeys \ &H10000
-        Dim X As Single = VB6.PixelsToTwipsX(EventArgs.X)
-        Dim Y As Single = VB6.PixelsToTwipsY(EventArgs.Y)
         ' The click left the mouse captured by the form. Releasing it and posting 0xA1 with wParam
         ' 2 lets Windows treat the press as a caption drag, which moves this borderless form.
         ReleaseCapture()

@@ -83,10 +83,6 @@ Public Class Cantsimp
 
     Private Sub Cantsimp_MouseDown(ByVal eventsender As Object, ByVal eventargs As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
 
-        'UPGRADE_WARNING: System.Windows.Forms.MouseButtons constant values will change in a future release.
-        Dim Button As Short = eventargs.Button \ &H100000
-        'UPGRADE_WARNING: System.Windows.Forms.Control.ModifierKeys constant values will change in a future release.
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
         ' Destroy the tooltips.
         TT1.Destroy()
 
@@ -99,10 +95,6 @@ Public Class Cantsimp
 
     Private Sub txtw_MouseDown(ByVal eventsender As Object, ByVal eventargs As System.Windows.Forms.MouseEventArgs) Handles txtw.MouseDown
 
-        'UPGRADE_WARNING: System.Windows.Forms.MouseButtons constant values will change in a future release.
-        Dim Button As Short = eventargs.Button \ &H100000
-        'UPGRADE_WARNING: System.Windows.Forms.Control.ModifierKeys constant values will change in a future release.
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
         ' Destroy the tooltips.
         TT1.Destroy()
 
@@ -110,10 +102,6 @@ Public Class Cantsimp
 
     Private Sub txtl_MouseDown(ByVal eventsender As Object, ByVal eventargs As System.Windows.Forms.MouseEventArgs) Handles txtl.MouseDown
 
-        'UPGRADE_WARNING: System.Windows.Forms.MouseButtons constant values will change in a future release.
-        Dim Button As Short = eventargs.Button \ &H100000
-        'UPGRADE_WARNING: System.Windows.Forms.Control.ModifierKeys constant values will change in a future release.
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
         ' Destroy the tooltips.
         TT1.Destroy()
 

@@ -582,8 +582,6 @@ Public Class Problem1
     End Sub
 
     Private Sub txtx_MouseDown(ByVal sender As Object, ByVal EventArgs As System.Windows.Forms.MouseEventArgs) Handles txtx.MouseDown
-        Dim Button As Short = EventArgs.Button \ &H100000
-        Dim Shift As Short = Control.ModifierKeys \ &H10000
         ' Clicking back into the box dismisses the validation balloon and hides the character.
         TT1.Destroy()
         If agentCharacter IsNot Nothing Then
@@ -593,8 +591,6 @@ Public Class Problem1
         End If
     End Sub
     Private Sub txtp2_MouseDown(ByVal sender As Object, ByVal EventArgs As System.Windows.Forms.MouseEventArgs) Handles txtp2.MouseDown
-        Dim Button As Short = EventArgs.Button \ &H100000
-        Dim Shift As Short = Control.ModifierKeys \ &H10000
         TT1.Destroy()
         If agentCharacter IsNot Nothing Then
             With agentCharacter
@@ -604,8 +600,6 @@ Public Class Problem1
     End Sub
 
     Private Sub txty_MouseDown(ByVal sender As Object, ByVal EventArgs As System.Windows.Forms.MouseEventArgs) Handles txty.MouseDown
-        Dim Button As Short = EventArgs.Button \ &H100000
-        Dim Shift As Short = Control.ModifierKeys \ &H10000
         TT1.Destroy()
         If agentCharacter IsNot Nothing Then
             With agentCharacter
@@ -614,8 +608,6 @@ Public Class Problem1
         End If
     End Sub
     Private Sub txtp1_MouseDown(ByVal sender As Object, ByVal EventArgs As System.Windows.Forms.MouseEventArgs) Handles txtp1.MouseDown
-        Dim Button As Short = EventArgs.Button \ &H100000
-        Dim Shift As Short = Control.ModifierKeys \ &H10000
         TT1.Destroy()
         If agentCharacter IsNot Nothing Then
             With agentCharacter
@@ -624,8 +616,6 @@ Public Class Problem1
         End If
     End Sub
     Private Sub txtz_MouseDown(ByVal sender As Object, ByVal EventArgs As System.Windows.Forms.MouseEventArgs) Handles txtz.MouseDown
-        Dim Button As Short = EventArgs.Button \ &H100000
-        Dim Shift As Short = Control.ModifierKeys \ &H10000
         TT1.Destroy()
         If agentCharacter IsNot Nothing Then
             With agentCharacter

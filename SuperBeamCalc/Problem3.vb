@@ -293,12 +293,6 @@ Public Class Problem3
     End Sub
 
     Private Sub txtp1_MouseDown(ByVal sender As Object, ByVal EventArgs As System.Windows.Forms.MouseEventArgs) Handles txtw.MouseDown, txtp1.MouseDown, txtp2.MouseDown, txtd1.MouseDown, txtd2.MouseDown, txtd3.MouseDown
-        Dim MouseButton As Short
-        Dim KeysPressed As Short
-
-        MouseButton = CShort(EventArgs.Button \ &H100000)     'Calculates which button is pressed
-
-        KeysPressed = CShort(System.Windows.Forms.Control.ModifierKeys \ &H10000)
         ' The balloon is removed only by a mouse press in one of the input boxes. Typing a valid
         ' number does not remove it.
         TT1.Destroy()

@@ -483,10 +483,6 @@ Partial Public Class Unit
    
   
     Private  Sub txtinl_MouseDown(ByVal eventsender As Object, ByVal eventargs As System.Windows.Forms.MouseEventArgs) Handles txtinl.MouseDown
-        Dim Button As Short
-        Dim Modifier As Short
-        Button = eventargs.Button \ &H100000
-        Modifier = Control.ModifierKeys \ &H10000
         ' Runs on every mouse press in the length input, whichever button is pressed.
         TT1.Destroy()
     End Sub

@@ -33,8 +33,6 @@ Public Class cantudl
     End Sub
 
     Private Sub Unit_MouseDown(ByVal eventsender As System.Object, ByVal eventargs As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
-        Dim button As Short = eventargs.Button \ &H100000
-        Dim shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
         TT1.Destroy()
     End Sub
 
@@ -69,14 +67,10 @@ Public Class cantudl
     End Sub
 
     Private Sub txtw_MouseDown(ByVal eventsender As System.Object, ByVal eventargs As System.Windows.Forms.MouseEventArgs) Handles txtw.MouseDown
-        Dim button As Short = eventargs.Button \ &H100000
-        Dim shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
         TT1.Destroy()
     End Sub
 
     Private Sub txtl_MouseDown(ByVal eventsender As System.Object, ByVal eventargs As System.Windows.Forms.MouseEventArgs) Handles txtl.MouseDown
-        Dim button As Short = eventargs.Button \ &H100000
-        Dim shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
         TT1.Destroy()
     End Sub
 End Class

@@ -533,8 +533,6 @@ Public Class frmMain
     End Sub
 
     Private Sub frmMain_MouseDown(ByVal eventsender As System.Object, ByVal eventargs As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
-        Dim button As Short = eventargs.Button \ &H100000
-        Dim shift As Short = Control.ModifierKeys \ &H10000
         TT1.Destroy()
     End Sub
 #End Region
@@ -552,8 +550,6 @@ Public Class frmMain
     End Sub
 
     Private Sub txtL_MouseDown(ByVal eventsender As System.Object, ByVal eventargs As System.Windows.Forms.MouseEventArgs) Handles txtL.MouseDown
-        Dim button As Short = eventargs.Button \ &H100000
-        Dim shift As Short = Control.ModifierKeys \ &H10000
         TT1.Destroy()
     End Sub
 

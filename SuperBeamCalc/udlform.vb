@@ -133,30 +133,18 @@ Public Class udlform
 
     Private Sub txtw_MouseDown(ByVal eventsender As Object, ByVal eventargs As System.Windows.Forms.MouseEventArgs) Handles txtw.MouseDown
 
-        Dim eventbutton As Short
-        Dim eventshift As Short
-        eventbutton = eventargs.Button \ &H100000
-        eventshift = Control.ModifierKeys \ &H10000
         ' Clicking in the box removes the balloon.
         TT1.Destroy()
     End Sub
 
     Private Sub txtl_MouseDown(ByVal eventsender As Object, ByVal eventargs As System.Windows.Forms.MouseEventArgs) Handles txtl.MouseDown
 
-        Dim eventbutton As Short
-        Dim eventshift As Short
-        eventbutton = eventargs.Button \ &H100000
-        eventshift = Control.ModifierKeys \ &H10000
         TT1.Destroy()
 
     End Sub
 
     Private Sub txtx_MouseDown(ByVal eventsender As Object, ByVal eventargs As System.Windows.Forms.MouseEventArgs) Handles txtx.MouseDown
 
-        Dim eventbutton As Short
-        Dim eventshift As Short
-        eventbutton = eventargs.Button \ &H100000
-        eventshift = Control.ModifierKeys \ &H10000
         TT1.Destroy()
 
     End Sub

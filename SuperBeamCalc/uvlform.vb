@@ -291,52 +291,35 @@ Public Class uvlform
     Dim TT2 As New CBalloonToolTip
 
     Private Sub txtw_MouseDown(ByVal eventsender As System.Object, ByVal eventargs As System.Windows.Forms.MouseEventArgs) Handles txtw.MouseDown
-        Dim Button As Short = eventargs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-
         ' A mouse press in any input box removes the balloon before the user edits.
         TT1.Destroy()
     End Sub
 
     Private Sub txtl_MouseDown(ByVal eventsender As System.Object, ByVal eventargs As System.Windows.Forms.MouseEventArgs) Handles txtl.MouseDown
-        Dim Button As Short = eventargs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
         TT1.Destroy()
     End Sub
 
     Private Sub txtl2_MouseDown(ByVal eventsender As System.Object, ByVal eventargs As System.Windows.Forms.MouseEventArgs) Handles txtl2.MouseDown
-        Dim Button As Short = eventargs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
         TT1.Destroy()
     End Sub
 
     Private Sub txtx2_MouseDown(ByVal eventsender As System.Object, ByVal eventargs As System.Windows.Forms.MouseEventArgs) Handles txtx2.MouseDown
-        Dim Button As Short = eventargs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
         TT1.Destroy()
     End Sub
 
     Private Sub txtw2_MouseDown(ByVal eventsender As System.Object, ByVal eventargs As System.Windows.Forms.MouseEventArgs) Handles txtw2.MouseDown
-        Dim Button As Short = eventargs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
         TT1.Destroy()
     End Sub
 
     Private Sub txtl3_MouseDown(ByVal eventsender As System.Object, ByVal eventargs As System.Windows.Forms.MouseEventArgs) Handles txtl3.MouseDown
-        Dim Button As Short = eventargs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
         TT1.Destroy()
     End Sub
 
     Private Sub txtx3_MouseDown(ByVal eventsender As System.Object, ByVal eventargs As System.Windows.Forms.MouseEventArgs) Handles txtx3.MouseDown
-        Dim Button As Short = eventargs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
         TT1.Destroy()
     End Sub
 
     Private Sub txtw3_MouseDown(ByVal eventsender As System.Object, ByVal eventargs As System.Windows.Forms.MouseEventArgs) Handles txtw3.MouseDown
-        Dim Button As Short = eventargs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
         TT1.Destroy()
     End Sub
 
